@@ -1,0 +1,415 @@
+Partial Public Class BrirobexDataset
+    Inherits Global.System.Data.DataSet
+    
+    Partial Public Class DOCUMENTO_LNDataTable
+        Inherits Global.System.Data.TypedTableBase(Of DOCUMENTO_LNRow)
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As DOCUMENTO_LNDataTable = CType(MyBase.Clone,DOCUMENTO_LNDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New DOCUMENTO_LNDataTable()
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub InitVars()
+            Me.columnCodigo_Auto = MyBase.Columns("Codigo_Auto")
+            Me.columnCodigo = MyBase.Columns("Codigo")
+            Me.columnCod_Prod = MyBase.Columns("Cod_Prod")
+            Me.columnQuantidade = MyBase.Columns("Quantidade")
+            Me.columnLargura = MyBase.Columns("Largura")
+            Me.columnAltura = MyBase.Columns("Altura")
+            Me.columnCBarras = MyBase.Columns("CBarras")
+            Me.columnArea = MyBase.Columns("Area")
+            Me.columnPeso_Unit = MyBase.Columns("Peso_Unit")
+            Me.columnPeso_TL = MyBase.Columns("Peso_TL")
+            Me.columnCodWork = MyBase.Columns("CodWork")
+            Me.columnNotas = MyBase.Columns("Notas")
+            Me.columnTpProd = MyBase.Columns("TpProd")
+            Me.columnCaixaDp = MyBase.Columns("CaixaDp")
+            Me.columnCod_Prod_Dp = MyBase.Columns("Cod_Prod_Dp")
+            Me.columnCaixaTrp = MyBase.Columns("CaixaTrp")
+            Me.columnCod_Prod_Trp = MyBase.Columns("Cod_Prod_Trp")
+            Me.columnArestaMM = MyBase.Columns("ArestaMM")
+            Me.columnArea_Unit = MyBase.Columns("Area_Unit")
+            Me.columnPreco_M2 = MyBase.Columns("Preco_M2")
+            Me.columnPreco_Unit = MyBase.Columns("Preco_Unit")
+            Me.columnDescontos = MyBase.Columns("Descontos")
+            Me.columnPreco_Total = MyBase.Columns("Preco_Total")
+            Me.columnDesconto_1 = MyBase.Columns("Desconto_1")
+            Me.columnDesconto_2 = MyBase.Columns("Desconto_2")
+            Me.columnDesconto_3 = MyBase.Columns("Desconto_3")
+            Me.columnNArestasLarg = MyBase.Columns("NArestasLarg")
+            Me.columnNArestasAlt = MyBase.Columns("NArestasAlt")
+            Me.columnInstalacao = MyBase.Columns("Instalacao")
+            Me.columnNPerfilAlt = MyBase.Columns("NPerfilAlt")
+            Me.columnNPerfilLarg = MyBase.Columns("NPerfilLarg")
+            Me.columnPronto = MyBase.Columns("Pronto")
+            Me.columnExecuting = MyBase.Columns("Executing")
+            Me.columnForma = MyBase.Columns("Forma")
+            Me.columnOptimizado = MyBase.Columns("Optimizado")
+            Me.columnLinha = MyBase.Columns("Linha")
+            Me.columnOptimizado2 = MyBase.Columns("Optimizado2")
+            Me.columnOptimizado3 = MyBase.Columns("Optimizado3")
+            Me.columnAreaOptz = MyBase.Columns("AreaOptz")
+            Me.columnExport_GRM = MyBase.Columns("Export_GRM")
+            Me.columnExport_GT = MyBase.Columns("Export_GT")
+            Me.columnExport_GTO = MyBase.Columns("Export_GTO")
+            Me.columnExport_OP = MyBase.Columns("Export_OP")
+            Me.columnExport_OPNC = MyBase.Columns("Export_OPNC")
+            Me.columnExport_OPM = MyBase.Columns("Export_OPM")
+            Me.columnExport_FT = MyBase.Columns("Export_FT")
+            Me.columnExport_ORC = MyBase.Columns("Export_ORC")
+            Me.columnExport_OPMT = MyBase.Columns("Export_OPMT")
+            Me.columnExport_NTD = MyBase.Columns("Export_NTD")
+            Me.columnExport_NTC = MyBase.Columns("Export_NTC")
+            Me.columnExport_VND = MyBase.Columns("Export_VND")
+            Me.columnCodGRM = MyBase.Columns("CodGRM")
+            Me.columnCodGT = MyBase.Columns("CodGT")
+            Me.columnCodGTO = MyBase.Columns("CodGTO")
+            Me.columnCodOP = MyBase.Columns("CodOP")
+            Me.columnCodOPNC = MyBase.Columns("CodOPNC")
+            Me.columnCodOPM = MyBase.Columns("CodOPM")
+            Me.columnCodFT = MyBase.Columns("CodFT")
+            Me.columnCodORC = MyBase.Columns("CodORC")
+            Me.columnCodOPMT = MyBase.Columns("CodOPMT")
+            Me.columnCodNTD = MyBase.Columns("CodNTD")
+            Me.columnCodNTC = MyBase.Columns("CodNTC")
+            Me.columnCodVND = MyBase.Columns("CodVND")
+            Me.columnPrioritario = MyBase.Columns("Prioritario")
+            Me.columnExport_DEV = MyBase.Columns("Export_DEV")
+            Me.columnExport_ENC = MyBase.Columns("Export_ENC")
+            Me.columnExport_EMP = MyBase.Columns("Export_EMP")
+            Me.columnCodDEV = MyBase.Columns("CodDEV")
+            Me.columnCodENC = MyBase.Columns("CodENC")
+            Me.columnCodEMP = MyBase.Columns("CodEMP")
+            Me.columnQuantProduzir = MyBase.Columns("QuantProduzir")
+            Me.columnArestaMM_2 = MyBase.Columns("ArestaMM_2")
+            Me.columnArestaMM_3 = MyBase.Columns("ArestaMM_3")
+            Me.columnQuantProduzido = MyBase.Columns("QuantProduzido")
+            Me.columnUMedida = MyBase.Columns("UMedida")
+            Me.columnValor1 = MyBase.Columns("Valor1")
+            Me.columnValor2 = MyBase.Columns("Valor2")
+            Me.columnValor3 = MyBase.Columns("Valor3")
+            Me.columnPrecoBase = MyBase.Columns("PrecoBase")
+            Me.columnValorCXDP = MyBase.Columns("ValorCXDP")
+            Me.columnValorCXTP = MyBase.Columns("ValorCXTP")
+            Me.columnPrecoManual = MyBase.Columns("PrecoManual")
+            Me.columnDescricao = MyBase.Columns("Descricao")
+            Me.columnTaxa_Iva = MyBase.Columns("Taxa_Iva")
+            Me.columnValor_Iva = MyBase.Columns("Valor_Iva")
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitClass()
+            Me.columnCodigo_Auto = New Global.System.Data.DataColumn("Codigo_Auto", GetType(Long), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCodigo_Auto)
+            Me.columnCodigo = New Global.System.Data.DataColumn("Codigo", GetType(Long), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCodigo)
+            Me.columnCod_Prod = New Global.System.Data.DataColumn("Cod_Prod", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCod_Prod)
+            Me.columnQuantidade = New Global.System.Data.DataColumn("Quantidade", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnQuantidade)
+            Me.columnLargura = New Global.System.Data.DataColumn("Largura", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLargura)
+            Me.columnAltura = New Global.System.Data.DataColumn("Altura", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAltura)
+            Me.columnCBarras = New Global.System.Data.DataColumn("CBarras", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCBarras)
+            Me.columnArea = New Global.System.Data.DataColumn("Area", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnArea)
+            Me.columnPeso_Unit = New Global.System.Data.DataColumn("Peso_Unit", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPeso_Unit)
+            Me.columnPeso_TL = New Global.System.Data.DataColumn("Peso_TL", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPeso_TL)
+            Me.columnCodWork = New Global.System.Data.DataColumn("CodWork", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCodWork)
+            Me.columnNotas = New Global.System.Data.DataColumn("Notas", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNotas)
+            Me.columnTpProd = New Global.System.Data.DataColumn("TpProd", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTpProd)
+            Me.columnCaixaDp = New Global.System.Data.DataColumn("CaixaDp", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCaixaDp)
+            Me.columnCod_Prod_Dp = New Global.System.Data.DataColumn("Cod_Prod_Dp", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCod_Prod_Dp)
+            Me.columnCaixaTrp = New Global.System.Data.DataColumn("CaixaTrp", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCaixaTrp)
+            Me.columnCod_Prod_Trp = New Global.System.Data.DataColumn("Cod_Prod_Trp", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCod_Prod_Trp)
+            Me.columnArestaMM = New Global.System.Data.DataColumn("ArestaMM", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnArestaMM)
+            Me.columnArea_Unit = New Global.System.Data.DataColumn("Area_Unit", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnArea_Unit)
+            Me.columnPreco_M2 = New Global.System.Data.DataColumn("Preco_M2", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPreco_M2)
+            Me.columnPreco_Unit = New Global.System.Data.DataColumn("Preco_Unit", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPreco_Unit)
+            Me.columnDescontos = New Global.System.Data.DataColumn("Descontos", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDescontos)
+            Me.columnPreco_Total = New Global.System.Data.DataColumn("Preco_Total", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPreco_Total)
+            Me.columnDesconto_1 = New Global.System.Data.DataColumn("Desconto_1", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDesconto_1)
+            Me.columnDesconto_2 = New Global.System.Data.DataColumn("Desconto_2", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDesconto_2)
+            Me.columnDesconto_3 = New Global.System.Data.DataColumn("Desconto_3", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDesconto_3)
+            Me.columnNArestasLarg = New Global.System.Data.DataColumn("NArestasLarg", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNArestasLarg)
+            Me.columnNArestasAlt = New Global.System.Data.DataColumn("NArestasAlt", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNArestasAlt)
+            Me.columnInstalacao = New Global.System.Data.DataColumn("Instalacao", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnInstalacao)
+            Me.columnNPerfilAlt = New Global.System.Data.DataColumn("NPerfilAlt", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNPerfilAlt)
+            Me.columnNPerfilLarg = New Global.System.Data.DataColumn("NPerfilLarg", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNPerfilLarg)
+            Me.columnPronto = New Global.System.Data.DataColumn("Pronto", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPronto)
+            Me.columnExecuting = New Global.System.Data.DataColumn("Executing", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnExecuting)
+            Me.columnForma = New Global.System.Data.DataColumn("Forma", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnForma)
+            Me.columnOptimizado = New Global.System.Data.DataColumn("Optimizado", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnOptimizado)
+            Me.columnLinha = New Global.System.Data.DataColumn("Linha", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLinha)
+            Me.columnOptimizado2 = New Global.System.Data.DataColumn("Optimizado2", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnOptimizado2)
+            Me.columnOptimizado3 = New Global.System.Data.DataColumn("Optimizado3", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnOptimizado3)
+            Me.columnAreaOptz = New Global.System.Data.DataColumn("AreaOptz", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAreaOptz)
+            Me.columnExport_GRM = New Global.System.Data.DataColumn("Export_GRM", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnExport_GRM)
+            Me.columnExport_GT = New Global.System.Data.DataColumn("Export_GT", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnExport_GT)
+            Me.columnExport_GTO = New Global.System.Data.DataColumn("Export_GTO", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnExport_GTO)
+            Me.columnExport_OP = New Global.System.Data.DataColumn("Export_OP", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnExport_OP)
+            Me.columnExport_OPNC = New Global.System.Data.DataColumn("Export_OPNC", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnExport_OPNC)
+            Me.columnExport_OPM = New Global.System.Data.DataColumn("Export_OPM", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnExport_OPM)
+            Me.columnExport_FT = New Global.System.Data.DataColumn("Export_FT", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnExport_FT)
+            Me.columnExport_ORC = New Global.System.Data.DataColumn("Export_ORC", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnExport_ORC)
+            Me.columnExport_OPMT = New Global.System.Data.DataColumn("Export_OPMT", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnExport_OPMT)
+            Me.columnExport_NTD = New Global.System.Data.DataColumn("Export_NTD", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnExport_NTD)
+            Me.columnExport_NTC = New Global.System.Data.DataColumn("Export_NTC", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnExport_NTC)
+            Me.columnExport_VND = New Global.System.Data.DataColumn("Export_VND", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnExport_VND)
+            Me.columnCodGRM = New Global.System.Data.DataColumn("CodGRM", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCodGRM)
+            Me.columnCodGT = New Global.System.Data.DataColumn("CodGT", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCodGT)
+            Me.columnCodGTO = New Global.System.Data.DataColumn("CodGTO", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCodGTO)
+            Me.columnCodOP = New Global.System.Data.DataColumn("CodOP", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCodOP)
+            Me.columnCodOPNC = New Global.System.Data.DataColumn("CodOPNC", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCodOPNC)
+            Me.columnCodOPM = New Global.System.Data.DataColumn("CodOPM", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCodOPM)
+            Me.columnCodFT = New Global.System.Data.DataColumn("CodFT", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCodFT)
+            Me.columnCodORC = New Global.System.Data.DataColumn("CodORC", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCodORC)
+            Me.columnCodOPMT = New Global.System.Data.DataColumn("CodOPMT", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCodOPMT)
+            Me.columnCodNTD = New Global.System.Data.DataColumn("CodNTD", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCodNTD)
+            Me.columnCodNTC = New Global.System.Data.DataColumn("CodNTC", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCodNTC)
+            Me.columnCodVND = New Global.System.Data.DataColumn("CodVND", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCodVND)
+            Me.columnPrioritario = New Global.System.Data.DataColumn("Prioritario", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPrioritario)
+            Me.columnExport_DEV = New Global.System.Data.DataColumn("Export_DEV", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnExport_DEV)
+            Me.columnExport_ENC = New Global.System.Data.DataColumn("Export_ENC", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnExport_ENC)
+            Me.columnExport_EMP = New Global.System.Data.DataColumn("Export_EMP", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnExport_EMP)
+            Me.columnCodDEV = New Global.System.Data.DataColumn("CodDEV", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCodDEV)
+            Me.columnCodENC = New Global.System.Data.DataColumn("CodENC", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCodENC)
+            Me.columnCodEMP = New Global.System.Data.DataColumn("CodEMP", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCodEMP)
+            Me.columnQuantProduzir = New Global.System.Data.DataColumn("QuantProduzir", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnQuantProduzir)
+            Me.columnArestaMM_2 = New Global.System.Data.DataColumn("ArestaMM_2", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnArestaMM_2)
+            Me.columnArestaMM_3 = New Global.System.Data.DataColumn("ArestaMM_3", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnArestaMM_3)
+            Me.columnQuantProduzido = New Global.System.Data.DataColumn("QuantProduzido", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnQuantProduzido)
+            Me.columnUMedida = New Global.System.Data.DataColumn("UMedida", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnUMedida)
+            Me.columnValor1 = New Global.System.Data.DataColumn("Valor1", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnValor1)
+            Me.columnValor2 = New Global.System.Data.DataColumn("Valor2", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnValor2)
+            Me.columnValor3 = New Global.System.Data.DataColumn("Valor3", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnValor3)
+            Me.columnPrecoBase = New Global.System.Data.DataColumn("PrecoBase", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPrecoBase)
+            Me.columnValorCXDP = New Global.System.Data.DataColumn("ValorCXDP", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnValorCXDP)
+            Me.columnValorCXTP = New Global.System.Data.DataColumn("ValorCXTP", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnValorCXTP)
+            Me.columnPrecoManual = New Global.System.Data.DataColumn("PrecoManual", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPrecoManual)
+            Me.columnDescricao = New Global.System.Data.DataColumn("Descricao", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDescricao)
+            Me.columnTaxa_Iva = New Global.System.Data.DataColumn("Taxa_Iva", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTaxa_Iva)
+            Me.columnValor_Iva = New Global.System.Data.DataColumn("Valor_Iva", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnValor_Iva)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnCodigo_Auto}, true))
+            Me.columnCodigo_Auto.AutoIncrement = true
+            Me.columnCodigo_Auto.AllowDBNull = false
+            Me.columnCodigo_Auto.ReadOnly = true
+            Me.columnCodigo_Auto.Unique = true
+            Me.columnCod_Prod.MaxLength = 30
+            Me.columnLargura.DefaultValue = CType(0,Integer)
+            Me.columnAltura.DefaultValue = CType(0,Integer)
+            Me.columnCBarras.MaxLength = 50
+            Me.columnArea.DefaultValue = CType(0,Decimal)
+            Me.columnPeso_Unit.DefaultValue = CType(0,Decimal)
+            Me.columnPeso_TL.DefaultValue = CType(0,Decimal)
+            Me.columnNotas.MaxLength = 160
+            Me.columnTpProd.MaxLength = 3
+            Me.columnCaixaDp.MaxLength = 30
+            Me.columnCod_Prod_Dp.MaxLength = 30
+            Me.columnCaixaTrp.MaxLength = 30
+            Me.columnCod_Prod_Trp.MaxLength = 30
+            Me.columnArestaMM.DefaultValue = CType(0,Integer)
+            Me.columnArea_Unit.DefaultValue = CType(0,Decimal)
+            Me.columnPreco_M2.DefaultValue = CType(0,Decimal)
+            Me.columnPreco_Unit.DefaultValue = CType(0,Decimal)
+            Me.columnDescontos.DefaultValue = CType(0,Decimal)
+            Me.columnPreco_Total.DefaultValue = CType(0,Decimal)
+            Me.columnDesconto_1.DefaultValue = CType(0,Decimal)
+            Me.columnDesconto_2.DefaultValue = CType(0,Decimal)
+            Me.columnDesconto_3.DefaultValue = CType(0,Decimal)
+            Me.columnNArestasLarg.DefaultValue = CType(0,Integer)
+            Me.columnNArestasAlt.DefaultValue = CType(0,Integer)
+            Me.columnInstalacao.DefaultValue = CType("A",String)
+            Me.columnInstalacao.MaxLength = 1
+            Me.columnNPerfilAlt.DefaultValue = CType(0,Integer)
+            Me.columnNPerfilLarg.DefaultValue = CType(0,Integer)
+            Me.columnPronto.DefaultValue = CType(false,Boolean)
+            Me.columnExecuting.DefaultValue = CType(false,Boolean)
+            Me.columnForma.DefaultValue = CType("0",String)
+            Me.columnForma.MaxLength = 50
+            Me.columnOptimizado.DefaultValue = CType(false,Boolean)
+            Me.columnLinha.DefaultValue = CType(0,Integer)
+            Me.columnOptimizado2.DefaultValue = CType(false,Boolean)
+            Me.columnOptimizado3.DefaultValue = CType(false,Boolean)
+            Me.columnAreaOptz.DefaultValue = CType(0,Decimal)
+            Me.columnExport_GRM.DefaultValue = CType(false,Boolean)
+            Me.columnExport_GT.DefaultValue = CType(false,Boolean)
+            Me.columnExport_GTO.DefaultValue = CType(false,Boolean)
+            Me.columnExport_OP.DefaultValue = CType(false,Boolean)
+            Me.columnExport_OPNC.DefaultValue = CType(false,Boolean)
+            Me.columnExport_OPM.DefaultValue = CType(false,Boolean)
+            Me.columnExport_FT.DefaultValue = CType(false,Boolean)
+            Me.columnExport_ORC.DefaultValue = CType(false,Boolean)
+            Me.columnExport_OPMT.DefaultValue = CType(false,Boolean)
+            Me.columnExport_NTD.DefaultValue = CType(false,Boolean)
+            Me.columnExport_NTC.DefaultValue = CType(false,Boolean)
+            Me.columnExport_VND.DefaultValue = CType(false,Boolean)
+            Me.columnCodGRM.MaxLength = 20
+            Me.columnCodGT.MaxLength = 20
+            Me.columnCodGTO.MaxLength = 20
+            Me.columnCodOP.MaxLength = 20
+            Me.columnCodOPNC.MaxLength = 20
+            Me.columnCodOPM.MaxLength = 20
+            Me.columnCodFT.MaxLength = 20
+            Me.columnCodORC.MaxLength = 20
+            Me.columnCodOPMT.MaxLength = 20
+            Me.columnCodNTD.MaxLength = 20
+            Me.columnCodNTC.MaxLength = 20
+            Me.columnCodVND.MaxLength = 20
+            Me.columnPrioritario.DefaultValue = CType(false,Boolean)
+            Me.columnExport_DEV.DefaultValue = CType(false,Boolean)
+            Me.columnExport_ENC.DefaultValue = CType(false,Boolean)
+            Me.columnExport_EMP.DefaultValue = CType(false,Boolean)
+            Me.columnCodDEV.MaxLength = 20
+            Me.columnCodENC.MaxLength = 20
+            Me.columnCodEMP.MaxLength = 20
+            Me.columnQuantProduzir.DefaultValue = CType(0,Integer)
+            Me.columnArestaMM_2.DefaultValue = CType(0,Integer)
+            Me.columnArestaMM_3.DefaultValue = CType(0,Integer)
+            Me.columnQuantProduzido.DefaultValue = CType(0,Integer)
+            Me.columnUMedida.MaxLength = 50
+            Me.columnValor1.DefaultValue = CType(0,Decimal)
+            Me.columnValor2.DefaultValue = CType(0,Decimal)
+            Me.columnValor3.DefaultValue = CType(0,Decimal)
+            Me.columnPrecoBase.DefaultValue = CType(0,Decimal)
+            Me.columnValorCXDP.DefaultValue = CType(0,Decimal)
+            Me.columnValorCXTP.DefaultValue = CType(0,Decimal)
+            Me.columnPrecoManual.DefaultValue = CType(false,Boolean)
+            Me.columnDescricao.MaxLength = 250
+            Me.columnValor_Iva.DefaultValue = CType(0,Decimal)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function NewDOCUMENTO_LNRow() As DOCUMENTO_LNRow
+            Return CType(Me.NewRow,DOCUMENTO_LNRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New DOCUMENTO_LNRow(builder)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(DOCUMENTO_LNRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            RaiseEvent DOCUMENTO_LNRowChanged(Me, New DOCUMENTO_LNRowChangeEvent(CType(e.Row,DOCUMENTO_LNRow), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            RaiseEvent DOCUMENTO_LNRowChanging(Me, New DOCUMENTO_LNRowChangeEvent(CType(e.Row,DOCUMENTO_LNRow), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            RaiseEvent DOCUMENTO_LNRowDeleted(Me, New DOCUMENTO_LNRowChangeEvent(CType(e.Row,DOCUMENTO_LNRow), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            RaiseEvent DOCUMENTO_LNRowDeleting(Me, New DOCUMENTO_LNRowChangeEvent(CType(e.Row,DOCUMENTO_LNRow), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub RemoveDOCUMENTO_LNRow(ByVal row As DOCUMENTO_LNRow)
+            Me.Rows.Remove(row)
+        End Sub
+        
+    End Class
+    
+End Class

@@ -1,0 +1,640 @@
+Partial Public Class BrirobexDataset
+    Inherits Global.System.Data.DataSet
+    
+    Partial Public Class CORESRow
+        Inherits Global.System.Data.DataRow
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Cod_Cor() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableCORES.Cod_CorColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Cod_Cor' in table 'CORES' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableCORES.Cod_CorColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Desc_Cor() As String
+            Get
+                Return CType(Me(Me.tableCORES.Desc_CorColumn),String)
+            End Get
+            Set
+                Me(Me.tableCORES.Desc_CorColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsCod_CorNull() As Boolean
+            Return Me.IsNull(Me.tableCORES.Cod_CorColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetCod_CorNull()
+            Me(Me.tableCORES.Cod_CorColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function GetPRODUTOSRows() As PRODUTOSRow()
+            If (Me.Table.ChildRelations("FK__PRODUTOS__Cor__73501C2F") Is Nothing) Then
+                Return New PRODUTOSRow(-1) {}
+            Else
+                Return CType(MyBase.GetChildRows(Me.Table.ChildRelations("FK__PRODUTOS__Cor__73501C2F")),PRODUTOSRow())
+            End If
+        End Function
+    End Class
+    
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
+    Public Class UMEDIDARow
+        Inherits Global.System.Data.DataRow
+        
+        Private tableUMEDIDA As UMEDIDADataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableUMEDIDA = CType(Me.Table,UMEDIDADataTable)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Cod_UM() As Integer
+            Get
+                Return CType(Me(Me.tableUMEDIDA.Cod_UMColumn),Integer)
+            End Get
+            Set
+                Me(Me.tableUMEDIDA.Cod_UMColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Descricao() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableUMEDIDA.DescricaoColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Descricao' in table 'UMEDIDA' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableUMEDIDA.DescricaoColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsDescricaoNull() As Boolean
+            Return Me.IsNull(Me.tableUMEDIDA.DescricaoColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetDescricaoNull()
+            Me(Me.tableUMEDIDA.DescricaoColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function GetPRODUTOSRowsByFK__PRODUTOS__UM_Ven__7720AD13() As PRODUTOSRow()
+            If (Me.Table.ChildRelations("FK__PRODUTOS__UM_Ven__7720AD13") Is Nothing) Then
+                Return New PRODUTOSRow(-1) {}
+            Else
+                Return CType(MyBase.GetChildRows(Me.Table.ChildRelations("FK__PRODUTOS__UM_Ven__7720AD13")),PRODUTOSRow())
+            End If
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function GetPRODUTOSRowsByFK__PRODUTOS__UM_Com__762C88DA() As PRODUTOSRow()
+            If (Me.Table.ChildRelations("FK__PRODUTOS__UM_Com__762C88DA") Is Nothing) Then
+                Return New PRODUTOSRow(-1) {}
+            Else
+                Return CType(MyBase.GetChildRows(Me.Table.ChildRelations("FK__PRODUTOS__UM_Com__762C88DA")),PRODUTOSRow())
+            End If
+        End Function
+    End Class
+    
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
+    Partial Public Class PRODUTOSRow
+        Inherits Global.System.Data.DataRow
+        
+        Private tablePRODUTOS As PRODUTOSDataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tablePRODUTOS = CType(Me.Table,PRODUTOSDataTable)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Descricao() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablePRODUTOS.DescricaoColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Descricao' in table 'PRODUTOS' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePRODUTOS.DescricaoColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Categoria() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablePRODUTOS.CategoriaColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Categoria' in table 'PRODUTOS' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePRODUTOS.CategoriaColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Tipo_Prod_1() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.tablePRODUTOS.Tipo_Prod_1Column),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Tipo_Prod_1' in table 'PRODUTOS' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePRODUTOS.Tipo_Prod_1Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Tipo_Prod_2() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.tablePRODUTOS.Tipo_Prod_2Column),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Tipo_Prod_2' in table 'PRODUTOS' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePRODUTOS.Tipo_Prod_2Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Tipo_Prod_3() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.tablePRODUTOS.Tipo_Prod_3Column),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Tipo_Prod_3' in table 'PRODUTOS' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePRODUTOS.Tipo_Prod_3Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Tipo_Prod_4() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.tablePRODUTOS.Tipo_Prod_4Column),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Tipo_Prod_4' in table 'PRODUTOS' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePRODUTOS.Tipo_Prod_4Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Tipo_Prod_5() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.tablePRODUTOS.Tipo_Prod_5Column),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Tipo_Prod_5' in table 'PRODUTOS' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePRODUTOS.Tipo_Prod_5Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Tipo_Prod_6() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.tablePRODUTOS.Tipo_Prod_6Column),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Tipo_Prod_6' in table 'PRODUTOS' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePRODUTOS.Tipo_Prod_6Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Peso() As Double
+            Get
+                Try 
+                    Return CType(Me(Me.tablePRODUTOS.PesoColumn),Double)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Peso' in table 'PRODUTOS' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePRODUTOS.PesoColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Cor() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablePRODUTOS.CorColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Cor' in table 'PRODUTOS' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePRODUTOS.CorColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Espessura() As Double
+            Get
+                Try 
+                    Return CType(Me(Me.tablePRODUTOS.EspessuraColumn),Double)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Espessura' in table 'PRODUTOS' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePRODUTOS.EspessuraColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Recorte_X1() As Double
+            Get
+                Try 
+                    Return CType(Me(Me.tablePRODUTOS.Recorte_X1Column),Double)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Recorte_X1' in table 'PRODUTOS' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePRODUTOS.Recorte_X1Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Recorte_Y1() As Double
+            Get
+                Try 
+                    Return CType(Me(Me.tablePRODUTOS.Recorte_Y1Column),Double)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Recorte_Y1' in table 'PRODUTOS' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePRODUTOS.Recorte_Y1Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Recorte_X2() As Double
+            Get
+                Try 
+                    Return CType(Me(Me.tablePRODUTOS.Recorte_X2Column),Double)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Recorte_X2' in table 'PRODUTOS' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePRODUTOS.Recorte_X2Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Recorte_Y2() As Double
+            Get
+                Try 
+                    Return CType(Me(Me.tablePRODUTOS.Recorte_Y2Column),Double)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Recorte_Y2' in table 'PRODUTOS' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePRODUTOS.Recorte_Y2Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Distancia_Min() As Double
+            Get
+                Try 
+                    Return CType(Me(Me.tablePRODUTOS.Distancia_MinColumn),Double)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Distancia_Min' in table 'PRODUTOS' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePRODUTOS.Distancia_MinColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Molatura() As Double
+            Get
+                Try 
+                    Return CType(Me(Me.tablePRODUTOS.MolaturaColumn),Double)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Molatura' in table 'PRODUTOS' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePRODUTOS.MolaturaColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Transv_X() As Double
+            Get
+                Try 
+                    Return CType(Me(Me.tablePRODUTOS.Transv_XColumn),Double)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Transv_X' in table 'PRODUTOS' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePRODUTOS.Transv_XColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Transv_Y() As Double
+            Get
+                Try 
+                    Return CType(Me(Me.tablePRODUTOS.Transv_YColumn),Double)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Transv_Y' in table 'PRODUTOS' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePRODUTOS.Transv_YColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Desperdicio_X() As Double
+            Get
+                Try 
+                    Return CType(Me(Me.tablePRODUTOS.Desperdicio_XColumn),Double)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Desperdicio_X' in table 'PRODUTOS' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePRODUTOS.Desperdicio_XColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Desperdicio_Y() As Double
+            Get
+                Try 
+                    Return CType(Me(Me.tablePRODUTOS.Desperdicio_YColumn),Double)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Desperdicio_Y' in table 'PRODUTOS' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePRODUTOS.Desperdicio_YColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Rec_Aut_Form() As Double
+            Get
+                Try 
+                    Return CType(Me(Me.tablePRODUTOS.Rec_Aut_FormColumn),Double)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Rec_Aut_Form' in table 'PRODUTOS' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePRODUTOS.Rec_Aut_FormColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Ang_Rec_Aut() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tablePRODUTOS.Ang_Rec_AutColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Ang_Rec_Aut' in table 'PRODUTOS' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePRODUTOS.Ang_Rec_AutColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Existencias() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tablePRODUTOS.ExistenciasColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Existencias' in table 'PRODUTOS' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePRODUTOS.ExistenciasColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Armazem() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablePRODUTOS.ArmazemColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Armazem' in table 'PRODUTOS' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePRODUTOS.ArmazemColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Cavalete() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablePRODUTOS.CavaleteColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Cavalete' in table 'PRODUTOS' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePRODUTOS.CavaleteColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Med_X() As Double
+            Get
+                Try 
+                    Return CType(Me(Me.tablePRODUTOS.Med_XColumn),Double)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Med_X' in table 'PRODUTOS' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePRODUTOS.Med_XColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Med_Y() As Double
+            Get
+                Try 
+                    Return CType(Me(Me.tablePRODUTOS.Med_YColumn),Double)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Med_Y' in table 'PRODUTOS' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePRODUTOS.Med_YColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Transv_XY() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablePRODUTOS.Transv_XYColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Transv_XY' in table 'PRODUTOS' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePRODUTOS.Transv_XYColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Desperdicio() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.tablePRODUTOS.DesperdicioColumn),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Desperdicio' in table 'PRODUTOS' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePRODUTOS.DesperdicioColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Notas() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablePRODUTOS.NotasColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Notas' in table 'PRODUTOS' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePRODUTOS.NotasColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property UM_Compra() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tablePRODUTOS.UM_CompraColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'UM_Compra' in table 'PRODUTOS' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePRODUTOS.UM_CompraColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property UM_Venda() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tablePRODUTOS.UM_VendaColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'UM_Venda' in table 'PRODUTOS' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePRODUTOS.UM_VendaColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property IVA() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablePRODUTOS.IVAColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'IVA' in table 'PRODUTOS' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePRODUTOS.IVAColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Fornecedor() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tablePRODUTOS.FornecedorColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Fornecedor' in table 'PRODUTOS' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePRODUTOS.FornecedorColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Ref_Forn() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablePRODUTOS.Ref_FornColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Ref_Forn' in table 'PRODUTOS' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePRODUTOS.Ref_FornColumn) = value
+            End Set
+        End Property
+        
+    End Class
+    
+End Class

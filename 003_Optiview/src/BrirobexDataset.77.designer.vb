@@ -1,0 +1,674 @@
+Option Strict Off
+Option Explicit On
+
+Partial Public Class BrirobexDataset
+    Inherits Global.System.Data.DataSet
+    
+    Partial Public Class A_Produzir_Cliente_MANRow
+        Inherits Global.System.Data.DataRow
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Area() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableA_Produzir_Cliente_MAN.AreaColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Area' in table 'A_Produzir_Cliente_MAN' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableA_Produzir_Cliente_MAN.AreaColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsCod_ProdNull() As Boolean
+            Return Me.IsNull(Me.tableA_Produzir_Cliente_MAN.Cod_ProdColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetCod_ProdNull()
+            Me(Me.tableA_Produzir_Cliente_MAN.Cod_ProdColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsdescricaoNull() As Boolean
+            Return Me.IsNull(Me.tableA_Produzir_Cliente_MAN.descricaoColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetdescricaoNull()
+            Me(Me.tableA_Produzir_Cliente_MAN.descricaoColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsQuantidadeNull() As Boolean
+            Return Me.IsNull(Me.tableA_Produzir_Cliente_MAN.QuantidadeColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetQuantidadeNull()
+            Me(Me.tableA_Produzir_Cliente_MAN.QuantidadeColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsAreaNull() As Boolean
+            Return Me.IsNull(Me.tableA_Produzir_Cliente_MAN.AreaColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetAreaNull()
+            Me(Me.tableA_Produzir_Cliente_MAN.AreaColumn) = Global.System.Convert.DBNull
+        End Sub
+    End Class
+    
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
+    Partial Public Class Produto_a_Produzir_MANRow
+        Inherits Global.System.Data.DataRow
+        
+        Private tableProduto_a_Produzir_MAN As Produto_a_Produzir_MANDataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableProduto_a_Produzir_MAN = CType(Me.Table,Produto_a_Produzir_MANDataTable)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Cod_Prod() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableProduto_a_Produzir_MAN.Cod_ProdColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Cod_Prod' in table 'Produto_a_Produzir_MAN' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableProduto_a_Produzir_MAN.Cod_ProdColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property descricao() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableProduto_a_Produzir_MAN.descricaoColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'descricao' in table 'Produto_a_Produzir_MAN' is DBNull"& _ 
+                            ".", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableProduto_a_Produzir_MAN.descricaoColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Quantidade() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableProduto_a_Produzir_MAN.QuantidadeColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Quantidade' in table 'Produto_a_Produzir_MAN' is DBNull"& _ 
+                            ".", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableProduto_a_Produzir_MAN.QuantidadeColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Area() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableProduto_a_Produzir_MAN.AreaColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Area' in table 'Produto_a_Produzir_MAN' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableProduto_a_Produzir_MAN.AreaColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsCod_ProdNull() As Boolean
+            Return Me.IsNull(Me.tableProduto_a_Produzir_MAN.Cod_ProdColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetCod_ProdNull()
+            Me(Me.tableProduto_a_Produzir_MAN.Cod_ProdColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsdescricaoNull() As Boolean
+            Return Me.IsNull(Me.tableProduto_a_Produzir_MAN.descricaoColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetdescricaoNull()
+            Me(Me.tableProduto_a_Produzir_MAN.descricaoColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsQuantidadeNull() As Boolean
+            Return Me.IsNull(Me.tableProduto_a_Produzir_MAN.QuantidadeColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetQuantidadeNull()
+            Me(Me.tableProduto_a_Produzir_MAN.QuantidadeColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsAreaNull() As Boolean
+            Return Me.IsNull(Me.tableProduto_a_Produzir_MAN.AreaColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetAreaNull()
+            Me(Me.tableProduto_a_Produzir_MAN.AreaColumn) = Global.System.Convert.DBNull
+        End Sub
+    End Class
+    
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
+    Partial Public Class Produto_Produzido_MANRow
+        Inherits Global.System.Data.DataRow
+        
+        Private tableProduto_Produzido_MAN As Produto_Produzido_MANDataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableProduto_Produzido_MAN = CType(Me.Table,Produto_Produzido_MANDataTable)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Cod_Prod() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableProduto_Produzido_MAN.Cod_ProdColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Cod_Prod' in table 'Produto_Produzido_MAN' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableProduto_Produzido_MAN.Cod_ProdColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property descricao() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableProduto_Produzido_MAN.descricaoColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'descricao' in table 'Produto_Produzido_MAN' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableProduto_Produzido_MAN.descricaoColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Quantidade() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableProduto_Produzido_MAN.QuantidadeColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Quantidade' in table 'Produto_Produzido_MAN' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableProduto_Produzido_MAN.QuantidadeColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Area() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableProduto_Produzido_MAN.AreaColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Area' in table 'Produto_Produzido_MAN' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableProduto_Produzido_MAN.AreaColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsCod_ProdNull() As Boolean
+            Return Me.IsNull(Me.tableProduto_Produzido_MAN.Cod_ProdColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetCod_ProdNull()
+            Me(Me.tableProduto_Produzido_MAN.Cod_ProdColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsdescricaoNull() As Boolean
+            Return Me.IsNull(Me.tableProduto_Produzido_MAN.descricaoColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetdescricaoNull()
+            Me(Me.tableProduto_Produzido_MAN.descricaoColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsQuantidadeNull() As Boolean
+            Return Me.IsNull(Me.tableProduto_Produzido_MAN.QuantidadeColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetQuantidadeNull()
+            Me(Me.tableProduto_Produzido_MAN.QuantidadeColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsAreaNull() As Boolean
+            Return Me.IsNull(Me.tableProduto_Produzido_MAN.AreaColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetAreaNull()
+            Me(Me.tableProduto_Produzido_MAN.AreaColumn) = Global.System.Convert.DBNull
+        End Sub
+    End Class
+    
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
+    Partial Public Class Produzido_Cliente_MANRow
+        Inherits Global.System.Data.DataRow
+        
+        Private tableProduzido_Cliente_MAN As Produzido_Cliente_MANDataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableProduzido_Cliente_MAN = CType(Me.Table,Produzido_Cliente_MANDataTable)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Nome_Cliente() As String
+            Get
+                Return CType(Me(Me.tableProduzido_Cliente_MAN.Nome_ClienteColumn),String)
+            End Get
+            Set
+                Me(Me.tableProduzido_Cliente_MAN.Nome_ClienteColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Cod_Prod() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableProduzido_Cliente_MAN.Cod_ProdColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Cod_Prod' in table 'Produzido_Cliente_MAN' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableProduzido_Cliente_MAN.Cod_ProdColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property descricao() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableProduzido_Cliente_MAN.descricaoColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'descricao' in table 'Produzido_Cliente_MAN' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableProduzido_Cliente_MAN.descricaoColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Quantidade() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableProduzido_Cliente_MAN.QuantidadeColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Quantidade' in table 'Produzido_Cliente_MAN' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableProduzido_Cliente_MAN.QuantidadeColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Area() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableProduzido_Cliente_MAN.AreaColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Area' in table 'Produzido_Cliente_MAN' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableProduzido_Cliente_MAN.AreaColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsCod_ProdNull() As Boolean
+            Return Me.IsNull(Me.tableProduzido_Cliente_MAN.Cod_ProdColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetCod_ProdNull()
+            Me(Me.tableProduzido_Cliente_MAN.Cod_ProdColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsdescricaoNull() As Boolean
+            Return Me.IsNull(Me.tableProduzido_Cliente_MAN.descricaoColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetdescricaoNull()
+            Me(Me.tableProduzido_Cliente_MAN.descricaoColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsQuantidadeNull() As Boolean
+            Return Me.IsNull(Me.tableProduzido_Cliente_MAN.QuantidadeColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetQuantidadeNull()
+            Me(Me.tableProduzido_Cliente_MAN.QuantidadeColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsAreaNull() As Boolean
+            Return Me.IsNull(Me.tableProduzido_Cliente_MAN.AreaColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetAreaNull()
+            Me(Me.tableProduzido_Cliente_MAN.AreaColumn) = Global.System.Convert.DBNull
+        End Sub
+    End Class
+    
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
+    Partial Public Class DELETEPASSRow
+        Inherits Global.System.Data.DataRow
+        
+        Private tableDELETEPASS As DELETEPASSDataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableDELETEPASS = CType(Me.Table,DELETEPASSDataTable)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property ID() As Integer
+            Get
+                Return CType(Me(Me.tableDELETEPASS.IDColumn),Integer)
+            End Get
+            Set
+                Me(Me.tableDELETEPASS.IDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property DELPASS() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDELETEPASS.DELPASSColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'DELPASS' in table 'DELETEPASS' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDELETEPASS.DELPASSColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsDELPASSNull() As Boolean
+            Return Me.IsNull(Me.tableDELETEPASS.DELPASSColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetDELPASSNull()
+            Me(Me.tableDELETEPASS.DELPASSColumn) = Global.System.Convert.DBNull
+        End Sub
+    End Class
+    
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
+    Partial Public Class CAPACIDADES_PRODRow
+        Inherits Global.System.Data.DataRow
+        
+        Private tableCAPACIDADES_PROD As CAPACIDADES_PRODDataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableCAPACIDADES_PROD = CType(Me.Table,CAPACIDADES_PRODDataTable)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property ID() As Integer
+            Get
+                Return CType(Me(Me.tableCAPACIDADES_PROD.IDColumn),Integer)
+            End Get
+            Set
+                Me(Me.tableCAPACIDADES_PROD.IDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property C_Vidro_Simp() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableCAPACIDADES_PROD.C_Vidro_SimpColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'C_Vidro_Simp' in table 'CAPACIDADES_PROD' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableCAPACIDADES_PROD.C_Vidro_SimpColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property C_Vidro_Dup() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableCAPACIDADES_PROD.C_Vidro_DupColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'C_Vidro_Dup' in table 'CAPACIDADES_PROD' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableCAPACIDADES_PROD.C_Vidro_DupColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property C_Tempera() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableCAPACIDADES_PROD.C_TemperaColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'C_Tempera' in table 'CAPACIDADES_PROD' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableCAPACIDADES_PROD.C_TemperaColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Usar_m2() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.tableCAPACIDADES_PROD.Usar_m2Column),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Usar_m2' in table 'CAPACIDADES_PROD' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableCAPACIDADES_PROD.Usar_m2Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Usar_Un() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.tableCAPACIDADES_PROD.Usar_UnColumn),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Usar_Un' in table 'CAPACIDADES_PROD' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableCAPACIDADES_PROD.Usar_UnColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property C_Vidro_Simp_Un() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableCAPACIDADES_PROD.C_Vidro_Simp_UnColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'C_Vidro_Simp_Un' in table 'CAPACIDADES_PROD' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableCAPACIDADES_PROD.C_Vidro_Simp_UnColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property C_Vidro_Dup_Un() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableCAPACIDADES_PROD.C_Vidro_Dup_UnColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'C_Vidro_Dup_Un' in table 'CAPACIDADES_PROD' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableCAPACIDADES_PROD.C_Vidro_Dup_UnColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsC_Vidro_SimpNull() As Boolean
+            Return Me.IsNull(Me.tableCAPACIDADES_PROD.C_Vidro_SimpColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetC_Vidro_SimpNull()
+            Me(Me.tableCAPACIDADES_PROD.C_Vidro_SimpColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsC_Vidro_DupNull() As Boolean
+            Return Me.IsNull(Me.tableCAPACIDADES_PROD.C_Vidro_DupColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetC_Vidro_DupNull()
+            Me(Me.tableCAPACIDADES_PROD.C_Vidro_DupColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsC_TemperaNull() As Boolean
+            Return Me.IsNull(Me.tableCAPACIDADES_PROD.C_TemperaColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetC_TemperaNull()
+            Me(Me.tableCAPACIDADES_PROD.C_TemperaColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsUsar_m2Null() As Boolean
+            Return Me.IsNull(Me.tableCAPACIDADES_PROD.Usar_m2Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetUsar_m2Null()
+            Me(Me.tableCAPACIDADES_PROD.Usar_m2Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsUsar_UnNull() As Boolean
+            Return Me.IsNull(Me.tableCAPACIDADES_PROD.Usar_UnColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetUsar_UnNull()
+            Me(Me.tableCAPACIDADES_PROD.Usar_UnColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsC_Vidro_Simp_UnNull() As Boolean
+            Return Me.IsNull(Me.tableCAPACIDADES_PROD.C_Vidro_Simp_UnColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetC_Vidro_Simp_UnNull()
+            Me(Me.tableCAPACIDADES_PROD.C_Vidro_Simp_UnColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsC_Vidro_Dup_UnNull() As Boolean
+            Return Me.IsNull(Me.tableCAPACIDADES_PROD.C_Vidro_Dup_UnColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetC_Vidro_Dup_UnNull()
+            Me(Me.tableCAPACIDADES_PROD.C_Vidro_Dup_UnColumn) = Global.System.Convert.DBNull
+        End Sub
+    End Class
+    
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
+    Partial Public Class CONFIGURACOESRow
+        Inherits Global.System.Data.DataRow
+        
+        Private tableCONFIGURACOES As CONFIGURACOESDataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableCONFIGURACOES = CType(Me.Table,CONFIGURACOESDataTable)
+        End Sub
+        
+    End Class
+    
+End Class

@@ -1,0 +1,8 @@
+Imports Optiview.BrirobexDataset
+Imports Microsoft.Win32
+Imports System.Data.SqlClient
+Imports System.Drawing.Printing
+
+Partial Class BrirobexDataset
+  
+End Class

@@ -1,0 +1,549 @@
+Imports FensaRia
+Imports System.Data.SqlClient
+Imports System.Drawing.Imaging
+Imports DevComponents.DotNetBar
+Imports System.Drawing.Printing
+
+Partial Public Class fmOptiview
+    Inherits System.Windows.Forms.Form
+
+    Public Structure Total_Vidros
+        Public Vidro As String
+        Public Actual As Integer
+        Public Total As Integer
+    End Structure
+    Public Structure InfoTotal_Vidros
+        Public ActualTotal() As String
+        Public InicioFim() As String
+    End Structure
+    Public Structure Estrutura_Cnc2
+        Dim Var As String
+        Dim medida As String
+        Dim P_Molde As String
+    End Structure
+
+    Private Sub fmOptiview_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Resize
+        ' Avanco_Chapa True steps whole sheets; False steps sections within a sheet. The Catch
+        ' absorbs redraws before SheetInfo_Array is filled.
+        If My.Settings.Avanco_Chapa = True Then
+            Try
+                Draw(SheetInfo_Array(curentSheet))
+            Catch : End Try
+        Else
+            Try
+                Draw_X_Em_X(SheetInfo_Array(curentSheet))
+            Catch : End Try
+        End If
+    End Sub
+
+    Private Sub fmOptiview_ResizeBegin(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ResizeBegin
+        Dim temp_control As Control
+
+        For Each temp_control In Me.Controls
+            ' The length check keeps Substring(0, 7) from throwing on names shorter than 7
+            ' characters.
+            If temp_control.Name.ToString.Length > 6 Then
+                ' Removes the "GLabel_" labels so the drawing after the resize starts without
+                ' them.
+                If temp_control.Name.ToString.Substring(0, 7).ToString = "GLabel_" Then
+                    Me.Controls.RemoveByKey(temp_control.Name.ToString)
+                    Application.DoEvents()
+                End If
+            End If
+        Next temp_control
+    End Sub
+
+    Private Sub btnPrevious_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnPrevious.Click
+        If My.Settings.Avanco_Chapa = True Then
+            btnNext.Enabled = True
+            btnLast.Enabled = True
+            If curentSheet > 0 Then
+                curentSheet = curentSheet - 1
+                Draw(SheetInfo_Array(curentSheet))
+                ' The label is 1-based: curentSheet 2 of 5 shows "3/5". Chapa_Actual is kept
+                ' 1-based alongside it.
+                lblchapa.Text = (curentSheet + 1) & "/" & NoUsedSheets.ToString
+                Chapa_Actual = Chapa_Actual - 1
+                If curentSheet = 0 Then
+                    btnPrevious.Enabled = False
+                    btnFirst.Enabled = False
+                End If
+            End If
+        Else
+            btnPrevious.Enabled = True
+            btnNext.Enabled = True
+            Current_X = Previous_X
+            Previous_X = Find_Previous_X(Current_X, SheetInfo_Array, curentSheet)
+            ' Current_X and Previous_X bound the visible section along the sheet length.
+            If curentSheet >= 0 Then
+                If curentSheet = 0 And Current_X = 0 Then
+                    btnPrevious.Enabled = False
+                End If
+                If (Previous_X = Current_X) And (curentSheet > 0) Then
+                    curentSheet = curentSheet - 1
+                    ' Walks forward over the previous sheet until the section ending at getLength
+                    ' is reached. Previous_X is left at that last section's start, so stepping
+                    ' back enters the sheet at its final section.
+                    Do Until Current_X = SheetInfo_Array(curentSheet).getLength
+                        Previous_X = Current_X
+                        Current_X = Find_Next_X(Current_X, SheetInfo_Array, curentSheet)
+                        If Current_X = -1 Then Current_X = SheetInfo_Array(curentSheet).getLength
+                    Loop
+                End If
+                ' Both bounds at 0 means the whole sheet is shown.
+                If (Previous_X = 0) And (Current_X = 0) Then
+                    Draw(SheetInfo_Array(curentSheet))
+                Else
+                    Draw_X_Em_X(SheetInfo_Array(curentSheet))
+                End If
+            End If
+        End If
+    End Sub
+
+    Private Sub btnNext_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnNext.Click
+        ' Blanks the picture before the next drawing.
+        Dim B As New Bitmap(Me.Picture1.Width, Me.Picture1.Height)
+        Dim g As Graphics = System.Drawing.Graphics.FromImage(B)
+        g.Clear(Color.White)
+        Me.Picture1.Image = B
+
+        If My.Settings.Avanco_Chapa = True Then
+            btnPrevious.Enabled = True
+            btnFirst.Enabled = True
+            If curentSheet < (NoUsedSheets - 1) Then
+                curentSheet = curentSheet + 1
+                Draw(SheetInfo_Array(curentSheet))
+                lblchapa.Text = (curentSheet + 1) & "/" & NoUsedSheets.ToString
+                Chapa_Actual = Chapa_Actual + 1
+                If curentSheet = (NoUsedSheets - 1) Then
+                    btnNext.Enabled = False
+                    btnLast.Enabled = False
+                End If
+            End If
+        Else
+            btnPrevious.Enabled = True
+            btnNext.Enabled = True
+            Previous_X = Current_X
+            Current_X = Find_Next_X(Current_X, SheetInfo_Array, curentSheet)
+            ' Find_Next_X returns -1 past the last cut. The section then ends at the sheet length.
+            If Current_X = -1 Then Current_X = SheetInfo_Array(curentSheet).getLength
+            ' Only when a sheet remains: disable Next once the last sheet's end is reached.
+            If curentSheet < NoUsedSheets Then
+                If (curentSheet = (NoUsedSheets - 1)) And (Current_X = SheetInfo_Array(curentSheet).getLength) Then
+                    btnNext.Enabled = False
+                End If
+                ' No advance means the current sheet has no more sections. Move to the next sheet
+                ' and reset both bounds to 0, which makes the whole sheet draw.
+                If (Previous_X = Current_X) Then
+                    curentSheet = curentSheet + 1
+                    Previous_X = 0
+                    Current_X = 0
+                End If
+                ' A section starting at the sheet end, or the reset to 0, draws the whole sheet
+                ' instead of a section.
+                If (Previous_X = SheetInfo_Array(curentSheet).getLength) Or ((Previous_X = 0) And (Current_X = 0)) Then
+                    Draw(SheetInfo_Array(curentSheet))
+                Else
+                    Draw_X_Em_X(SheetInfo_Array(curentSheet))
+                End If
+            End If
+        End If
+    End Sub
+
+    Private Sub btnLast_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnLast.Click
+        If My.Settings.Avanco_Chapa = True Then
+            ' First and Last only act in sheet-by-sheet mode.
+            Draw(SheetInfo_Array(NoUsedSheets - 1))
+            lblchapa.Text = NoUsedSheets.ToString & "/" & NoUsedSheets.ToString
+            curentSheet = NoUsedSheets - 1
+            Chapa_Actual = NoUsedSheets
+            btnNext.Enabled = False
+            btnLast.Enabled = False
+            btnPrevious.Enabled = True
+            btnFirst.Enabled = True
+        End If
+    End Sub
+
+    Private Sub btnFirst_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnFirst.Click
+        If My.Settings.Avanco_Chapa = True Then
+            Draw(SheetInfo_Array(0))
+            lblchapa.Text = "1" & "/" & NoUsedSheets.ToString
+            curentSheet = 0
+            Chapa_Actual = 1
+            btnPrevious.Enabled = False
+            btnFirst.Enabled = False
+            btnNext.Enabled = True
+            btnLast.Enabled = True
+        End If
+    End Sub
+
+    Private Function GetLargMin(ByVal TVidro As String)
+        ' 6000 is returned when the query or the conversion throws, after the warning. GetAltMin
+        ' follows the same pattern.
+        Dim Mylargmin As Integer = 6000
+        Dim SQLCMD As SqlCommand
+        Dim MyConnection As SqlConnection = Nothing
+        Dim ConnString As String = My.Settings.BrirobexConnectionString
+
+        Try
+            MyConnection = New SqlConnection(ConnString)
+
+            SQLCMD = New SqlCommand()
+            With SQLCMD
+                .CommandType = CommandType.Text
+                .CommandText = "SELECT top(1) DESPERDICIO_X FROM PRODUTOS WHERE CODIGO = @Codigo"
+                .Parameters.AddWithValue("@Codigo", TVidro)
+                .Connection = MyConnection
+            End With
+
+            MyConnection.Open()
+            Mylargmin = SQLCMD.ExecuteScalar
+
+        Catch ex As Exception
+            MessageBoxEx.Show("Erro ao verificar largura minima reintrodução automática de stock!", Application.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Warning)
+        Finally
+            MyConnection.Close()
+        End Try
+
+        Return Mylargmin
+    End Function
+
+    Private Function GetAltMin(ByVal TVidro As String)
+        Dim MyAltmin As Integer = 6000
+        Dim SQLCMD As SqlCommand
+        Dim MyConnection As SqlConnection = Nothing
+        Dim ConnString As String = My.Settings.BrirobexConnectionString
+
+        Try
+            MyConnection = New SqlConnection(ConnString)
+
+            SQLCMD = New SqlCommand()
+            With SQLCMD
+                .CommandType = CommandType.Text
+                .CommandText = "SELECT top(1) DESPERDICIO_Y FROM PRODUTOS WHERE CODIGO = @Codigo"
+                .Parameters.AddWithValue("@Codigo", TVidro)
+                .Connection = MyConnection
+            End With
+
+            MyConnection.Open()
+            MyAltmin = SQLCMD.ExecuteScalar
+
+        Catch ex As Exception
+            MessageBoxEx.Show("Erro ao verificar altura minima reintrodução automática de stock!", Application.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Warning)
+        Finally
+            MyConnection.Close()
+        End Try
+
+        Return MyAltmin
+    End Function
+
+    Private Function PermiteReIntroduzStock(ByVal TVidro As String)
+        ' An error reads as "not allowed", so no offcut dialog appears.
+        Dim PTenro As Boolean = False
+        Dim SQLCMD As SqlCommand
+        Dim MyConnection As SqlConnection = Nothing
+        Dim ConnString As String = My.Settings.BrirobexConnectionString
+
+        Try
+            MyConnection = New SqlConnection(ConnString)
+
+            SQLCMD = New SqlCommand()
+            With SQLCMD
+                .CommandType = CommandType.Text
+                .CommandText = "SELECT top(1) DESPERDICIO FROM PRODUTOS WHERE CODIGO = @Codigo"
+                .Parameters.AddWithValue("@Codigo", TVidro)
+                .Connection = MyConnection
+            End With
+
+            MyConnection.Open()
+            PTenro = SQLCMD.ExecuteScalar
+
+        Catch ex As Exception
+            MessageBoxEx.Show("Erro ao verificar reintrodução automática de stock deste tipo de vidro!", Application.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Warning)
+            PTenro = False
+        Finally
+            MyConnection.Close()
+        End Try
+
+        Return PTenro
+    End Function
+
+
+    Private Sub GetRetalhos(ByVal Sheet As SheetInfo)
+        Dim NoWastes As Integer = Sheet.getNoWastes
+        Dim Desp_X, Desp_Y As Integer
+        Dim Wast As Waste
+        Dim AltMin, LargMin As Integer
+
+        For I = 0 To (NoWastes - 1)
+
+            Wast = Sheet.getWaste(i)
+            tx = Wast.getTx
+            ty = Wast.getTy
+            bx = Wast.getBx
+            by = Wast.getBy
+
+            Desp_X = Math.Abs(bx - tx)
+            Desp_Y = Math.Abs(by - ty)
+            ' Both minimums are queried again for every offcut, using the product code in
+            ' lblProduto.
+            LargMin = GetLargMin(lblProduto.Text)
+            AltMin = GetAltMin(lblProduto.Text)
+
+
+            ' An offcut is kept in either orientation. With LargMin 500 and AltMin 300, a 400 x
+            ' 600 offcut passes through the second test (400 >= 300 and 600 >= 500).
+            If ((Desp_X >= LargMin) And (Desp_Y >= AltMin)) Or ((Desp_X >= AltMin) And (Desp_Y >= LargMin)) Then
+                With DGridRetalhos.Rows
+                    ' Values go in column order: width, height, 1, 0.
+                    .Add(CStr(Math.Abs(bx - tx)), CStr(Math.Abs(by - ty)), 1, 0)
+                End With
+            End If
+
+        Next
+
+    End Sub
+    ''' <summary>
+    ''' Offcuts from every used sheet are gathered, then copied cell by cell into frmRetalhos. Both
+    ''' grids need the same columns in the same order.
+    ''' </summary>
+    Private Sub Fill_Grid_Retalhos()
+        DGridRetalhos.Rows.Clear()
+
+        For K = 0 To (NoUsedSheets - 1)
+            GetRetalhos(SheetInfo_Array(K))
+        Next
+
+        Dim Frmretalhos As New frmRetalhos
+
+        For i = 0 To (DGridRetalhos.RowCount - 1)
+            Frmretalhos.DGridRetalhos.Rows.Add(DGridRetalhos.Rows(i).Cells.Cast(Of DataGridViewCell).Select(
+                                          Function(c) c.Value).ToArray())
+        Next
+        Frmretalhos.LabelX2.Text = lblProduto.Text
+        Frmretalhos.ShowDialog()
+    End Sub
+
+    Private Sub btnTerminar_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+        Dim Resp
+        Dim MyConnection As SqlConnection = Nothing
+        Dim ConnString As String = My.Settings.BrirobexConnectionString
+        Dim SQLCMD As SqlCommand
+        Dim MSG As Boolean = False
+
+        ' The lot code is read from column 1 of the first row, so the grid must hold at least one
+        ' row.
+        CodLote = LOTES_LNDataGridView.Rows.Item(0).Cells(1).Value
+
+        MyConnection = New SqlConnection(ConnString)
+        SQLCMD = New SqlCommand()
+
+        Resp = MsgBox("Ao fechar esta janela marcar a optimização como cortada. Deseja continuar?", MsgBoxStyle.YesNo + MsgBoxStyle.Question, Application.ProductName())
+
+        If Resp = MsgBoxResult.Yes Then
+
+            ' ShowDialog blocks, so the offcut dialog is finished before any database update runs.
+            If PermiteReIntroduzStock(lblProduto.Text) = True Then Fill_Grid_Retalhos()
+
+            'ACTUALIZAÇÃO DO ESTADO DOS CORTES--------------------------------
+            With SQLCMD
+                ' 1 is CommandType.Text.
+                .CommandType = 1
+                ' The same "ready" update runs on each of the three work tables. It only touches
+                ' the 'CORTE' step of lines that belong to this lot.
+                .CommandText = "UPDATE DOCUMENTO_WORK_LN " & _
+                                "SET Pronto = 1 " & _
+                                "WHERE CODLINHADOCUMENTO IN " & _
+                                "(SELECT DISTINCT dbo.DOCUMENTO_LN.Codigo_Auto " & _
+                                "FROM dbo.DOCUMENTO_LN INNER JOIN " & _
+                                "dbo.DOCUMENTO_CB ON dbo.DOCUMENTO_LN.Codigo = dbo.DOCUMENTO_CB.Codigo_Auto INNER JOIN " & _
+                                "dbo.LOTES_LN ON dbo.DOCUMENTO_CB.Codigo = dbo.LOTES_LN.Cod_OP AND " & _
+                                "dbo.DOCUMENTO_LN.Linha = dbo.LOTES_LN.Cod_Linha " & _
+                                "WHERE (dbo.LOTES_LN.Cod_Lote = @CodLote )) AND CodWork = 'CORTE'"
+                ' The command object is reused, so its parameters are cleared before each new
+                ' statement.
+                .Parameters.Clear()
+                ' Appending "" turns a Nothing cell value into an empty string before it is bound.
+                .Parameters.AddWithValue("@CodLote", CodLote & "")
+                .Connection = MyConnection
+            End With
+            ' One connection serves every statement below. Each statement commits on its own, so
+            ' an exception partway leaves the earlier updates in place and the form open.
+            MyConnection.Open()
+            SQLCMD.ExecuteNonQuery()
+
+            With SQLCMD
+                .CommandType = 1
+                .CommandText = "UPDATE DOCUMENTO_WORK_LN_2 " & _
+                                "SET Pronto = 1 " & _
+                                "WHERE CODLINHADOCUMENTO IN " & _
+                                "(SELECT DISTINCT dbo.DOCUMENTO_LN.Codigo_Auto " & _
+                                "FROM dbo.DOCUMENTO_LN INNER JOIN " & _
+                                "dbo.DOCUMENTO_CB ON dbo.DOCUMENTO_LN.Codigo = dbo.DOCUMENTO_CB.Codigo_Auto INNER JOIN " & _
+                                "dbo.LOTES_LN ON dbo.DOCUMENTO_CB.Codigo = dbo.LOTES_LN.Cod_OP AND " & _
+                                "dbo.DOCUMENTO_LN.Linha = dbo.LOTES_LN.Cod_Linha " & _
+                                "WHERE (dbo.LOTES_LN.Cod_Lote = @CodLote )) AND CodWork = 'CORTE'"
+                .Parameters.Clear()
+                .Parameters.AddWithValue("@CodLote", CodLote & "")
+                .Connection = MyConnection
+            End With
+            SQLCMD.ExecuteNonQuery()
+
+            With SQLCMD
+                .CommandType = 1
+                .CommandText = "UPDATE DOCUMENTO_WORK_LN_3 " & _
+                                "SET Pronto = 1 " & _
+                                "WHERE CODLINHADOCUMENTO IN " & _
+                                "(SELECT DISTINCT dbo.DOCUMENTO_LN.Codigo_Auto " & _
+                                "FROM dbo.DOCUMENTO_LN INNER JOIN " & _
+                                "dbo.DOCUMENTO_CB ON dbo.DOCUMENTO_LN.Codigo = dbo.DOCUMENTO_CB.Codigo_Auto INNER JOIN " & _
+                                "dbo.LOTES_LN ON dbo.DOCUMENTO_CB.Codigo = dbo.LOTES_LN.Cod_OP AND " & _
+                                "dbo.DOCUMENTO_LN.Linha = dbo.LOTES_LN.Cod_Linha " & _
+                                "WHERE (dbo.LOTES_LN.Cod_Lote = @CodLote )) AND CodWork = 'CORTE'"
+                .Parameters.Clear()
+                .Parameters.AddWithValue("@CodLote", CodLote & "")
+                .Connection = MyConnection
+            End With
+            SQLCMD.ExecuteNonQuery()
+
+            'ACTUALIZAÇÃO DO ESTADO DAS PEÇAS---------------------------------
+            For i As Integer = 0 To (LOTES_LNDataGridView.RowCount - 1)
+                With SQLCMD
+                    .CommandType = 1
+                    .CommandText = "UPDATE DOCUMENTO_CB " & _
+                                    "SET DATA_INICIO = GETDATE(), " & _
+                                    "EXECUTING = 1 " & _
+                                    "WHERE CODIGO = @Codigo"
+                    .Parameters.Clear()
+                    .Parameters.AddWithValue("@Codigo", LOTES_LNDataGridView.Rows.Item(i).Cells(2).Value & "")
+                    .Connection = MyConnection
+                End With
+                SQLCMD.ExecuteNonQuery()
+
+                With SQLCMD
+                    .CommandType = 1
+                    ' Lines with TPPROD 'PC' are left unflagged.
+                    .CommandText = "UPDATE DOCUMENTO_LN " & _
+                                    "SET EXECUTING = 1 WHERE TPPROD <> 'PC' AND " & _
+                                    "CODIGO IN " & _
+                                    "(SELECT CODIGO_AUTO FROM DOCUMENTO_CB " & _
+                                    "WHERE CODIGO = @Codigo)"
+                    .Parameters.Clear()
+                    .Parameters.AddWithValue("@Codigo", LOTES_LNDataGridView.Rows.Item(i).Cells(2).Value & "")
+                    .Connection = MyConnection
+                End With
+                SQLCMD.ExecuteNonQuery()
+            Next
+
+            'ACTUALIZAR O ESTADO DO LOTE
+            With SQLCMD
+                .CommandType = 1
+                .CommandText = "UPDATE LOTES_CB " & _
+                                "SET  Cortado = 1 " & _
+                                "WHERE Cod_Lote = @CodLote "
+                .Parameters.Clear()
+                .Parameters.AddWithValue("@CodLote", CodLote & "")
+                .Connection = MyConnection
+            End With
+            SQLCMD.ExecuteNonQuery()
+
+            'ACTUALIZAÇÃO DO STOCK INDICADOR-----------------------------------------------------------------------------------
+            For i As Integer = 0 To (NoUsedSheets - 1)
+                With SQLCMD
+                    .CommandType = 1
+                    ' Stock rows store the full sheet size: Med_y is getWidth plus getEsbX and
+                    ' Med_x is getLength plus getEsbY. For example, getLength 3150 with getEsbY 60
+                    ' matches Med_x 3210. Every used sheet subtracts one, so three sheets of the
+                    ' same size subtract three.
+                    .CommandText = "update PRODUTOS set " & _
+                                    "existencias = existencias - 1, " & _
+                                    "existen_dispon = existen_dispon - 1 " & _
+                                    "WHERE armazem = 'Armazém Chapa' and " & _
+                                    "(Codigo = @Codigo) AND " & _
+                                    "(Med_y = " & SheetInfo_Array(i).getWidth + SheetInfo_Array(i).getEsbX & ") AND (Med_x = " & SheetInfo_Array(i).getLength + SheetInfo_Array(i).getEsbY & ")"
+                    .Parameters.Clear()
+                    .Parameters.AddWithValue("@Codigo", lblProduto.Text & "")
+                    .Connection = MyConnection
+                End With
+                SQLCMD.ExecuteNonQuery()
+
+                Dim CodFornecedorVidro As String = Get_CodForLote(CodeLoteV)
+                ' Val gives 0 for an empty or non-numeric code. Supplier stock is only touched
+                ' when the lot's supplier code parses above zero.
+                If Val(CodFornecedorVidro) > 0 Then
+                    With SQLCMD
+                        .CommandType = 1
+                        .CommandText = "SELECT dbo.PRODUTOS_FORNECEDORES.CodAuto " & _
+                                            "FROM dbo.PRODUTOS INNER JOIN " & _
+                                            "dbo.PRODUTOS_FORNECEDORES ON dbo.PRODUTOS.Cod_Auto = dbo.PRODUTOS_FORNECEDORES.CodPrdAuto " & _
+                                            "WHERE (dbo.PRODUTOS_FORNECEDORES.CodFornecedor = @CodFornecedor) AND (dbo.PRODUTOS_FORNECEDORES.CodProduto = @Codigo) AND " & _
+                                            "(dbo.PRODUTOS.Med_X = " & SheetInfo_Array(i).getLength + SheetInfo_Array(i).getEsbY & ") AND (dbo.PRODUTOS.Med_Y = " & SheetInfo_Array(i).getWidth + SheetInfo_Array(i).getEsbX & ")"
+                        .Parameters.Clear()
+                        .Parameters.AddWithValue("@CodFornecedor", CodFornecedorVidro & "")
+                        .Parameters.AddWithValue("@Codigo", lblProduto.Text & "")
+                        .Connection = MyConnection
+                    End With
+                    ' Picks the supplier-product row matching this product, supplier and full
+                    ' sheet size, with the same size sums as the stock update above.
+                    Chapa = SQLCMD.ExecuteScalar()
+
+                    With SQLCMD
+                        .CommandType = 1
+                        .CommandText = "update PRODUTOS_FORNECEDORES set " & _
+                                        "Stock = Stock - 1 " & _
+                                        "WHERE CodAuto = " & "'" & CStr(Chapa) & "'"
+                        .Parameters.Clear()
+                        .Connection = MyConnection
+                    End With
+                    SQLCMD.ExecuteNonQuery()
+                End If
+
+            Next
+
+            Me.Close()
+
+        Else
+            Return
+        End If
+
+    End Sub
+
+    Private Function Get_CodForLote(ByVal CodLote As String)
+        ' An error leaves the empty string. With Val, that means no supplier stock update.
+        Dim Codfornecedor As String = String.Empty
+        Dim SQLCMD As SqlCommand
+        Dim MyConnection As SqlConnection = Nothing
+        Dim ConnString As String = My.Settings.BrirobexConnectionString
+
+        Try
+            MyConnection = New SqlConnection(ConnString)
+
+            SQLCMD = New SqlCommand()
+            With SQLCMD
+                .CommandType = CommandType.Text
+                .CommandText = "SELECT CODFORNECEDOR FROM LOTES_CB WHERE COD_LOTE = @CodLote"
+                .Parameters.AddWithValue("@CodLote", CodLote & "")
+                .Connection = MyConnection
+            End With
+            MyConnection.Open()
+            Codfornecedor = SQLCMD.ExecuteScalar
+
+
+        Catch ex As Exception
+            MsgBox("Erro ao verificar código do fornecedor!", MsgBoxStyle.Exclamation, Application.ProductName.ToString)
+        Finally
+            MyConnection.Close()
+        End Try
+
+        Return Codfornecedor
+    End Function
+
+    Private Sub btnCancelar_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+        Me.Close()
+    End Sub
+
+    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        LerPortaLPT()
+    End Sub
+
+End Class
