@@ -324,7 +324,7 @@ Partial Public Class fmOptiview
         Frmretalhos.ShowDialog()
     End Sub
 
-    Private Sub btnTerminar_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub btnTerminar_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnTerminar.Click
         Dim Resp
         Dim MyConnection As SqlConnection = Nothing
         Dim ConnString As String = My.Settings.BrirobexConnectionString
@@ -538,12 +538,121 @@ Partial Public Class fmOptiview
         Return Codfornecedor
     End Function
 
-    Private Sub btnCancelar_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub btnCancelar_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnCancelar.Click
         Me.Close()
     End Sub
 
-    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         LerPortaLPT()
+    End Sub
+
+    Private Sub fmOptiview_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' The binding sources chain sheets, pieces, wastes and cuts to the lot's optimisation
+        ' through the dataset's relations.
+        Me.OptimizacoesTableAdapter.FillByLote(Me.BrirobexDataset.Optimizacoes, CodeLoteV)
+        Me.SheetInfoTableAdapter.Fill(Me.BrirobexDataset.SheetInfo)
+        Me.PieceTableAdapter.Fill(Me.BrirobexDataset.Piece)
+        Me.WasteTableAdapter.Fill(Me.BrirobexDataset.Waste)
+        Me.CutTableAdapter.Fill(Me.BrirobexDataset.Cut)
+        Me.LOTES_LNTableAdapter.FillByCodigoLote(Me.BrirobexDataset.LOTES_LN, CInt(CodeLoteV))
+
+        lblLote.Text = CodeLoteV
+        lblProduto.Text = GetProdutoFromLoteCB(CodeLoteV)
+        Preenche_Lpedidos_GridFormas()
+        SheetInfo_Array = Carrega_SheetInfo()
+        NoUsedSheets = SheetInfoDataGridView.RowCount
+
+        ' Draw reads the quantities of each piece from the slot of its sheet's index.
+        For s As Integer = 0 To NoUsedSheets - 1
+            Dim Indice As Integer = SheetInfo_Array(s).getSheetIndex
+            If Indice > UBound(InfoLinhasVidros) Then ReDim Preserve InfoLinhasVidros(Indice)
+            ReDim InfoLinhasVidros(Indice).ActualTotal(SheetInfo_Array(s).getNoPieces)
+            ReDim InfoLinhasVidros(Indice).InicioFim(SheetInfo_Array(s).getNoPieces)
+            Teste(SheetInfo_Array(s))
+        Next
+
+        Configura_Botoes(My.Settings.Avanco_Chapa)
+        btnFirst.Enabled = False
+        btnPrevious.Enabled = False
+        If My.Settings.Avanco_Chapa And NoUsedSheets = 1 Then
+            btnNext.Enabled = False
+            btnLast.Enabled = False
+        End If
+        curentSheet = 0
+        Chapa_Actual = 1
+        Draw(SheetInfo_Array(0))
+    End Sub
+
+    ''' <summary>
+    ''' Splits a sheet's CNC text into axis/value pairs, which the drawing shows in txtCnc.
+    ''' </summary>
+    Private Sub SepararCnc(ByVal Texto As String)
+        Dim Separador As New FensaRia.FensaRia
+        Dim Separado As Object = Separador(Texto)
+        CNC_Dados = Separador.CNC_Dados
+        NoCuttings_CNC = Separador.NoCuttings_CNC
+    End Sub
+
+    ''' <summary>
+    ''' Writes the lot's cutting file for the default cutting machine, through the exporter named
+    ''' by its maker and model, into its folder.
+    ''' </summary>
+    Private Sub ToolStripButton5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton5.Click
+        Dim Maquina As New DataTable
+        Dim Produto As New DataTable
+        Dim MaquinaAdapter As New SqlDataAdapter("SELECT TOP 1 * FROM View_Maquinas WHERE Predefinicao = 1", My.Settings.BrirobexConnectionString)
+        Dim ProdutoAdapter As New SqlDataAdapter("SELECT TOP 1 Espessura, Descricao FROM PRODUTOS WHERE Codigo = @Codigo", My.Settings.BrirobexConnectionString)
+        ProdutoAdapter.SelectCommand.Parameters.AddWithValue("@Codigo", lblProduto.Text)
+        MaquinaAdapter.Fill(Maquina)
+        ProdutoAdapter.Fill(Produto)
+        If Maquina.Rows.Count = 0 Or Produto.Rows.Count = 0 Then
+            MessageBoxEx.Show("Não existe máquina de corte predefinida ou produto do lote!", Application.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Warning)
+            Exit Sub
+        End If
+
+        Chapa_CodChapa = lblProduto.Text
+        Chapa_Espessura = Val(Produto.Rows(0)("Espessura") & "")
+        Dim Pasta As String = Maquina.Rows(0)("Pasta_OPT") & ""
+        Dim Fabricante As String = Maquina.Rows(0)("DFabricante") & ""
+        Dim Modelo As String = Fabricante & "_" & Maquina.Rows(0)("Modelo")
+        If Fabricante = "TecnoMetal" Then Modelo = Fabricante
+
+        Dim Exportador As New FensaRia.FensaRia
+        Exportador.infoSheet = SheetInfo_Array
+        ReDim Exportador.indexListaDeChapas(NoUsedSheets - 1)
+        For c As Integer = 0 To NoUsedSheets - 1
+            Exportador.indexListaDeChapas(c) = c
+        Next
+
+        Select Case Modelo
+            Case "Turomas_Turomas"
+                Exportador.Turomas_Turomas(lblchapa.Text, Pasta, CodeLoteV, NoUsedSheets, Chapa_Espessura, Chapa_CodChapa)
+            Case "TecnoMetal"
+                Exportador.TecnoMetal(lblchapa.Text, Pasta, CodeLoteV, NoUsedSheets, Chapa_Espessura, Chapa_CodChapa)
+            Case "Bavelloni_Syncro"
+                Exportador.Bavelloni_Syncro(lblchapa.Text, Pasta, CodeLoteV, NoUsedSheets, Chapa_Espessura, Chapa_CodChapa)
+            Case "Bavelloni_REV372PR"
+                Exportador.Bavelloni_REV372PR(lblchapa.Text, Pasta, CodeLoteV, NoUsedSheets, Chapa_Espessura, Chapa_CodChapa)
+            Case "Intermac_Intermac"
+                Exportador.Intermac_Intermac(lblchapa.Text, Pasta, CodeLoteV, NoUsedSheets, Chapa_Espessura, Chapa_CodChapa, _
+                                             Produto.Rows(0)("Descricao") & "", inf_chapa(curentSheet).LowE, Application.ProductVersion)
+            Case Else
+                MessageBoxEx.Show("Não existe exportação para a máquina " & Modelo & "!", Application.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Warning)
+        End Select
+    End Sub
+
+    Dim Pedal_Em_Baixo As Boolean = False
+
+    ''' <summary>
+    ''' With the pedal in use, a press (status bit 6, pin 10, going to 0) does what Next does,
+    ''' once however long it is held.
+    ''' </summary>
+    Private Sub LerPortaLPT()
+        If My.Settings.UsaPedal = "True" Then
+            Dim Pressionado As Boolean = Pedal_Pressionado()
+            If Pressionado And Not Pedal_Em_Baixo Then btnNext.PerformClick()
+            Pedal_Em_Baixo = Pressionado
+        End If
     End Sub
 
 End Class

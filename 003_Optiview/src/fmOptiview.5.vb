@@ -180,6 +180,7 @@ Partial Public Class fmOptiview
         txtfile = txtfile.Replace("L3C", " W ")
         txtfile = txtfile.Replace("L4C", " Q ")
         txtfile = txtfile.Replace("L5C", " R ")
+        SepararCnc(txtfile)
 
         Draw_Piece = False
 

@@ -78,8 +78,8 @@ Partial Public Class fmOptiview
 
             peca = Sheet.getUsed(i)
             cutID = peca.getExternalID()
-            dim1 = MostrarQTD(dem_ID)
-            Dim k As Integer = 0
+            dim1 = MostrarQTD(cutID)
+            Dim k As Integer = Sheet.getSheetIndex
             InfoLinhasVidros(k).ActualTotal(i) = dim1
 
         Next

@@ -126,6 +126,7 @@ Partial Public Class fmOptiview
     cnc = cnc.Replace("L3C", " W ")
     cnc = cnc.Replace("L4C", " Q ")
     cnc = cnc.Replace("L5C", " R ")
+    SepararCnc(cnc)
 
     Dim waste As FensaRia.Waste
     Dim corte As FensaRia.Cut
@@ -255,7 +256,7 @@ Partial Public Class fmOptiview
         ' A missing sheet entry or piece index leaves the text empty, so nothing shows for this
         ' piece.
         Try
-          Temp_string = InfoLinhasVidros.Item(Value).ActualTotal.Item(i).ToString
+          Temp_string = InfoLinhasVidros(Value).ActualTotal(i).ToString
 
         Catch ex As Exception
 
@@ -270,7 +271,7 @@ Partial Public Class fmOptiview
         Dim Value As Integer = Sheet.getSheetIndex
         Dim Temp_string As String = ""
         Try
-          Temp_string = InfoLinhasVidros.Item(Value).InicioFim.Item(i).ToString
+          Temp_string = InfoLinhasVidros(Value).InicioFim(i).ToString
         Catch ex As Exception
 
         End Try
@@ -1309,7 +1310,7 @@ Partial Public Class fmOptiview
                   lblgh11.Text = txt_comprimento_1.ToString
                   lblgh11.rotationAngle = 0
                   lblgh11.Font = font_2s
-                  Dim text_size11 As SizeF = grfx.MeasureString(txt_altura_1.ToString, font_2s)
+                  Dim text_size11 As SizeF = grfx.MeasureString(txt_comprimento_1.ToString, font_2s)
                   lblgh11.Location = New Point(TX_RECEIBO_COT + ((BX_RECEIBO_COT - TX_RECEIBO_COT) / 2) - text_size11.Width / 2, TY_RECEIBO_COT - text_size11.Height - 1)
                   lblgh11.Height = text_size11.Height
                   lblgh11.Width = text_size11.Width
