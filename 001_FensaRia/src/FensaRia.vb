@@ -485,9 +485,9 @@ Partial Public Class FensaRia
             sw.WriteLine("G59XL170YL171CL172")
             sw.WriteLine("EDL172")
             sw.WriteLine("L918=0")
-            ' Unlike Bavelloni_Syncro, this trim line depends on EsbX, the closing one on EsbY,
+            ' Unlike Bavelloni_Syncro, each trim line is written only where there is that trim,
             ' and M02 follows the N6 block.
-            If EsbX > 0 Then
+            If EsbY > 0 Then
                 sw.WriteLine("L6=" & EsbY.ToString & ".0" & "L7=0.0" & "L8=90" & "L13=" & EsbY.ToString & ".0" & "L14=" & (CurrentSheet.getWidth + EsbX).ToString & ".0" & "G77H9030")
             End If
 
@@ -508,7 +508,7 @@ Partial Public Class FensaRia
                 sw.WriteLine()
             Next
 
-            If EsbY > 0 Then
+            If EsbX > 0 Then
                 sw.WriteLine("L6=" & (0 + EsbY).ToString & ".0" & "L7=" & (EsbX).ToString & ".0" & "L8=0" & "L13=" & (CurrentSheet.getLength + EsbX).ToString & ".0" & "L14=" & (EsbX).ToString & ".0" & "G77H9030")
             End If
             sw.WriteLine("ED0")
