@@ -610,9 +610,9 @@ Partial Public Class Configuracoes
     End Sub
 
     ''' <summary>
-    ''' Last swatch handler. TextBox4 through TextBox27 gives 24 swatches, each wired through its
-    ''' own Handles clause rather than one shared handler. A swatch control with no handler here
-    ''' changes no field when clicked.
+    ''' TextBox4 through TextBox27, TextBox47 and TextBox48 give 26 swatches here, each wired
+    ''' through its own Handles clause rather than one shared handler. A swatch control with no
+    ''' handler here changes no field when clicked.
     ''' </summary>
     Private Sub TextBox27_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles TextBox27.MouseClick
         If Cor_Contador.CheckState = CheckState.Checked Then
@@ -638,6 +638,56 @@ Partial Public Class Configuracoes
             TxtOF.BackColor = TextBox27.BackColor
         End If
 
+    End Sub
+
+    Private Sub TextBox47_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles TextBox47.MouseClick
+        If Cor_Contador.CheckState = CheckState.Checked Then
+            Txt_Contador.BackColor = TextBox47.BackColor
+        End If
+        If Cor_Desp_Fim.CheckState = CheckState.Checked Then
+            TxtDesp_Fim.BackColor = TextBox47.BackColor
+        End If
+
+        If Cor_Desp_Inicio.CheckState = CheckState.Checked Then
+            TxtDesp_Inicio.BackColor = TextBox47.BackColor
+        End If
+        If Cor_Medidas.CheckState = CheckState.Checked Then
+            TxtMedidas.BackColor = TextBox47.BackColor
+        End If
+        If Cor_Vidro_Fim.CheckState = CheckState.Checked Then
+            TxtVidro_Fim.BackColor = TextBox47.BackColor
+        End If
+        If Cor_Vidro_Inicio.CheckState = CheckState.Checked Then
+            TxtVidro_Inicio.BackColor = TextBox47.BackColor
+        End If
+        If Cor_OF.CheckState = CheckState.Checked Then
+            TxtOF.BackColor = TextBox47.BackColor
+        End If
+    End Sub
+
+    Private Sub TextBox48_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles TextBox48.MouseClick
+        If Cor_Contador.CheckState = CheckState.Checked Then
+            Txt_Contador.BackColor = TextBox48.BackColor
+        End If
+        If Cor_Desp_Fim.CheckState = CheckState.Checked Then
+            TxtDesp_Fim.BackColor = TextBox48.BackColor
+        End If
+
+        If Cor_Desp_Inicio.CheckState = CheckState.Checked Then
+            TxtDesp_Inicio.BackColor = TextBox48.BackColor
+        End If
+        If Cor_Medidas.CheckState = CheckState.Checked Then
+            TxtMedidas.BackColor = TextBox48.BackColor
+        End If
+        If Cor_Vidro_Fim.CheckState = CheckState.Checked Then
+            TxtVidro_Fim.BackColor = TextBox48.BackColor
+        End If
+        If Cor_Vidro_Inicio.CheckState = CheckState.Checked Then
+            TxtVidro_Inicio.BackColor = TextBox48.BackColor
+        End If
+        If Cor_OF.CheckState = CheckState.Checked Then
+            TxtOF.BackColor = TextBox48.BackColor
+        End If
     End Sub
 
 #End Region

@@ -153,7 +153,7 @@ Partial Public Class Configuracoes
             CheckBox3.Checked = False
         End If
         ' The pedal's advance choices and Button1 are enabled only when the saved pedal setting is
-        ' on. This is set once, from the stored value, when the form loads.
+        ' on. CheckBox1's click sets them the same way when the box changes.
         If My.Settings.UsaPedal = "True" Then
             CheckBox1.Checked = True
             rdbPedal_Chapa.Enabled = True
@@ -172,6 +172,30 @@ Partial Public Class Configuracoes
         TxtOF.BackColor = My.Settings.Cor_OF
         TxtVidro_Fim.BackColor = My.Settings.Cor_Vidro_Fim
         TxtVidro_Inicio.BackColor = My.Settings.Cor_Vidro_Inicio
+    End Sub
+
+    Private Sub CheckBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox1.Click
+        If CheckBox1.Checked = True Then
+            rdbPedal_Chapa.Enabled = True
+            rdbPedal_X.Enabled = True
+            Button1.Enabled = True
+        Else
+            rdbPedal_Chapa.Enabled = False
+            rdbPedal_X.Enabled = False
+            Button1.Enabled = False
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Tests the pedal: reads the parallel port as the drawing form does and says whether the
+    ''' pedal is pressed.
+    ''' </summary>
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        If Pedal_Premido() Then
+            MsgBox("Pedal premido.", MsgBoxStyle.Information, Application.ProductName)
+        Else
+            MsgBox("Pedal não premido.", MsgBoxStyle.Information, Application.ProductName)
+        End If
     End Sub
 
     ''' <summary>
