@@ -649,7 +649,7 @@ Partial Public Class fmOptiview
     ''' </summary>
     Private Sub LerPortaLPT()
         If My.Settings.UsaPedal = "True" Then
-            Dim Pressionado As Boolean = Pedal_Pressionado()
+            Dim Pressionado As Boolean = Pedal_Premido()
             If Pressionado And Not Pedal_Em_Baixo Then btnNext.PerformClick()
             Pedal_Em_Baixo = Pressionado
         End If
