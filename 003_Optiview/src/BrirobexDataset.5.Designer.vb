@@ -2,7 +2,7 @@ Partial Public Class BrirobexDataset
     Inherits Global.System.Data.DataSet
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
-    Friend Sub InitVars(ByVal initTable As Boolean)
+    Friend Overloads Sub InitVars(ByVal initTable As Boolean)
         Me.tableCLIENTES = CType(MyBase.Tables("CLIENTES"),CLIENTESDataTable)
         If (initTable = true) Then
             If (Not (Me.tableCLIENTES) Is Nothing) Then
