@@ -29,6 +29,8 @@ Module Program
             Return 2
         End If
         dbFile = Path.GetFullPath(dbFile)
+        ' varchar parameters come in code page 1252, the one of the collation given at login.
+        Encoding.RegisterProvider(CodePagesEncodingProvider.Instance)
 
         If Not File.Exists(dbFile) Then
             If schemaFile Is Nothing Then

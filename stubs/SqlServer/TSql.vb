@@ -150,9 +150,16 @@ Friend Module TSql
         Dim result As New List(Of List(Of Token))
         Dim current As New List(Of Token)
         Dim depth As Integer = 0
-        For Each t As Token In Tokenize(sql)
+        Dim all As List(Of Token) = Tokenize(sql)
+        For i As Integer = 0 To all.Count - 1
+            Dim t As Token = all(i)
             If t.IsPunct("(") Then depth += 1
             If t.IsPunct(")") Then depth -= 1
+            ' SET option ON|OFF starts a statement of its own, with or without a semicolon before it.
+            If t.IsWord("SET") AndAlso depth <= 0 AndAlso IsSetOption(all, i) AndAlso current.Any(Function(x) x.Significant) Then
+                result.Add(current)
+                current = New List(Of Token)
+            End If
             If t.IsPunct(";") AndAlso depth <= 0 Then
                 If current.Any(Function(x) x.Significant) Then result.Add(current)
                 current = New List(Of Token)
@@ -162,6 +169,16 @@ Friend Module TSql
         Next
         If current.Any(Function(x) x.Significant) Then result.Add(current)
         Return result
+    End Function
+
+    ' SET followed by an option name and ON or OFF.
+    Private Function IsSetOption(all As List(Of Token), at As Integer) As Boolean
+        Dim words As New List(Of Token)
+        For k As Integer = at + 1 To all.Count - 1
+            If all(k).Significant Then words.Add(all(k))
+            If words.Count = 2 Then Exit For
+        Next
+        Return words.Count = 2 AndAlso words(0).Kind = TokenKind.Word AndAlso (words(1).IsWord("ON") OrElse words(1).IsWord("OFF"))
     End Function
 
     ' The first word of a statement, upper case.

@@ -23,6 +23,7 @@ Friend Class TdsSession
     Private transaction As SqliteTransaction
     Private transactionId As Long
     Private packetSize As Integer = 4096
+    Private formatOnly As Boolean
 
     Public Sub New(client As TcpClient, dbFile As String)
         Me.client = client
@@ -252,6 +253,9 @@ Friend Class TdsSession
         Dim verb As String = TSql.Verb(tokens)
         Select Case verb
             Case "SET", "USE"
+                ' SET FMTONLY ON: SELECTs answer with their columns only, other statements do nothing.
+                Dim words As List(Of Token) = tokens.Where(Function(x) x.Significant).ToList()
+                If words.Count >= 3 AndAlso words(1).IsWord("FMTONLY") Then formatOnly = words(2).IsWord("ON")
                 writer.Done(doneToken, more, 0, 0)
                 Return
             Case "BEGIN", "COMMIT", "ROLLBACK"
@@ -260,6 +264,10 @@ Friend Class TdsSession
                 Return
         End Select
 
+        If formatOnly AndAlso verb <> "SELECT" Then
+            writer.Done(doneToken, more, 0, 0)
+            Return
+        End If
         Dim sql As String = TSql.Translate(tokens, parameters.Keys)
         Dim rows As New List(Of Object())
         Dim columns As New List(Of ColumnInfo)
@@ -289,6 +297,7 @@ Friend Class TdsSession
         End Using
         If verb = "CREATE" OrElse verb = "DROP" OrElse verb = "ALTER" Then Database.SchemaChanged()
 
+        If formatOnly Then rows.Clear()
         If columns.Count > 0 Then
             ' Texts longer than a column's declared length go as (max).
             For i As Integer = 0 To columns.Count - 1
