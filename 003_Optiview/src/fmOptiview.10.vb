@@ -555,6 +555,18 @@ Partial Public Class fmOptiview
         Me.WasteTableAdapter.Fill(Me.BrirobexDataset.Waste)
         Me.CutTableAdapter.Fill(Me.BrirobexDataset.Cut)
         Me.LOTES_LNTableAdapter.FillByCodigoLote(Me.BrirobexDataset.LOTES_LN, CInt(CodeLoteV))
+        ' Under Mono a binding source loses the relation the designer names before its DataSource,
+        ' and a hidden grid keeps the columns of the list it was first bound to, so both are bound
+        ' again now that the dataset holds the lot.
+        SheetInfoBindingSource.DataMember = "FK_SheetInfo_Optimizacoes"
+        PieceBindingSource.DataMember = "FK_Piece_Optimizacoes"
+        WasteBindingSource.DataMember = "FK_Waste_SheetInfo"
+        CutBindingSource.DataMember = "FK_Cut_SheetInfo"
+        For Each Grelha As DataGridView In New DataGridView() {SheetInfoDataGridView, PieceDataGridView, WasteDataGridView, CutDataGridView}
+            Dim Origem As Object = Grelha.DataSource
+            Grelha.DataSource = Nothing
+            Grelha.DataSource = Origem
+        Next
 
         lblLote.Text = CodeLoteV
         lblProduto.Text = GetProdutoFromLoteCB(CodeLoteV)

@@ -8,8 +8,8 @@ INSERT INTO LOTES_CB (Cod_Lote, Data, Optz, Cod_Produto, Cortado) VALUES (2, '20
 INSERT INTO LOTES_CB (Cod_Lote, Data, Optz, Cod_Produto, Cortado) VALUES (3, '2026-12-02', 0, 'VD4', 0);
 
 -- Three plain 1000 x 500 pieces of line 1 of order G-0012-1, one 800 x 600 piece with a hole.
-INSERT INTO LOTES_LN (Cod_Lote, Cod_OP, Cod_Linha, Med_X, Med_Y, Quantidade, CodForma) VALUES (1, 'G-0012-1', '1', 10000, 5000, 3, '0');
-INSERT INTO LOTES_LN (Cod_Lote, Cod_OP, Cod_Linha, Med_X, Med_Y, Quantidade, CodForma) VALUES (1, 'G-0013-1', '1', 8000, 6000, 1, '1');
+INSERT INTO LOTES_LN (Cod_Lote, Cod_OP, Cod_Linha, Med_X, Med_Y, Quantidade, CodForma, Quant_Seguranca) VALUES (1, 'G-0012-1', '1', 10000, 5000, 3, '0', 0);
+INSERT INTO LOTES_LN (Cod_Lote, Cod_OP, Cod_Linha, Med_X, Med_Y, Quantidade, CodForma, Quant_Seguranca) VALUES (1, 'G-0013-1', '1', 8000, 6000, 1, '1', 0);
 INSERT INTO TABELA_MOLDES_CB (Codigo_Auto, Descricao, CodForma, MrgTop, MrgBot, MrgEsq, MrgDir, Diametro, Raio, Altura, AltEsq, AltDir, Base, AnguloEnt, AnguloSai)
 VALUES (1, 'Furo', 1, 200, 200, 300, 300, 200, 100, 600, 600, 600, 800, 0, 0);
 
