@@ -26,6 +26,10 @@ Public Class ConfAtOrders
         ' This call is required by the designer.
         InitializeComponent()
 
+        ' Mono sizes a toolbar text box by its text, which leaves the empty scan boxes 0 wide.
+        txtConfCodigo.TextBox.MinimumSize = New Size(200, 0)
+        txtExecCodigo.TextBox.MinimumSize = New Size(200, 0)
+
     End Sub
 
     Private Sub ConfAtOrders_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
