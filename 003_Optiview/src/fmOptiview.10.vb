@@ -125,8 +125,9 @@ Partial Public Class fmOptiview
             btnNext.Enabled = True
             Previous_X = Current_X
             Current_X = Find_Next_X(Current_X, SheetInfo_Array, curentSheet)
-            ' Find_Next_X returns -1 past the last cut. The section then ends at the sheet length.
-            If Current_X = -1 Then Current_X = SheetInfo_Array(curentSheet).getLength
+            ' Find_Next_X returns -1 past the last cut. The sheet then ends where the last section
+            ' did (a right-side machine's last cut), or at the sheet length when it has none.
+            If Current_X = -1 Then Current_X = IIf(Previous_X > 0, Previous_X, SheetInfo_Array(curentSheet).getLength)
             ' Only when a sheet remains: disable Next once the last sheet's end is reached.
             If curentSheet < NoUsedSheets Then
                 If (curentSheet = (NoUsedSheets - 1)) And (Current_X = SheetInfo_Array(curentSheet).getLength) Then

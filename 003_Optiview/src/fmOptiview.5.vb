@@ -1013,9 +1013,10 @@ Partial Public Class fmOptiview
 
                         P_Referencia = InStr(X_Key, " ", CompareMethod.Binary)
 
-                        ' X_Key must contain a space; with none P_Referencia is 0 and Substring(0,
-                        ' -1) throws. For example "AB 0042-3/7" gives reference "AB", number "42"
-                        ' and piece "7", so the label reads "AB42/7".
+                        ' The reference ends at the first space, or at the first "-" when there is
+                        ' none. For example "AB 0042-3/7" gives reference "AB", number "42" and
+                        ' piece "7", so the label reads "AB42/7"; "G-0012-1/1" reads "G12/1".
+                        If P_Referencia = 0 Then P_Referencia = InStr(X_Key, "-", CompareMethod.Binary)
                         text_Reference = X_Key.Substring(0, P_Referencia - 1)
                         obj_str = X_Key.Substring(P_Referencia, X_Key.Length - P_Referencia)
 
