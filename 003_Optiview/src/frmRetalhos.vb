@@ -25,11 +25,13 @@ Public Class frmRetalhos
     ''' product's row with one unit.
     ''' </summary>
     Private Sub Entra_Stock(ByVal Armazem As String, ByVal Largura As Double, ByVal Altura As Double)
+        ' The query gives the rows up to that size; the unit goes on the one of that very size.
         PRODUTOSTableAdapter.FillByProdLoteMedidas(Stock, LabelX2.Text, Armazem, Largura, Altura)
+        Dim Linha As BrirobexDataset.PRODUTOSRow = Stock.FirstOrDefault(Function(p) p.Med_X = Largura And p.Med_Y = Altura)
 
-        If Stock.Count > 0 Then
-            Stock(0).Existencias = Stock(0).Existencias + 1
-            Stock(0).Existen_Dispon = Stock(0).Existen_Dispon + 1
+        If Linha IsNot Nothing Then
+            Linha.Existencias = Linha.Existencias + 1
+            Linha.Existen_Dispon = Linha.Existen_Dispon + 1
         Else
             Dim Valores() As Object = Produto(0).ItemArray
             ' Nothing lets the new row take its own key.
