@@ -377,7 +377,7 @@ Partial Public Class FensaRia
                 sw.WriteLine()
             Next
 
-            sw.WriteLine("L6=" & (0 + EsbY).ToString & ".0" & "L7=" & (EsbX).ToString & ".0" & "L8=0" & "L13=" & (CurrentSheet.getLength + EsbX).ToString & ".0" & "L14=" & (EsbX).ToString & ".0" & "G77H9030")
+            sw.WriteLine("L6=" & (0 + EsbY).ToString & ".0" & "L7=" & (EsbX).ToString & ".0" & "L8=0" & "L13=" & (CurrentSheet.getLength + EsbY).ToString & ".0" & "L14=" & (EsbX).ToString & ".0" & "G77H9030")
             sw.WriteLine("ED0")
             sw.WriteLine("G59XYC")
             sw.WriteLine("N12")
@@ -509,7 +509,7 @@ Partial Public Class FensaRia
             Next
 
             If EsbX > 0 Then
-                sw.WriteLine("L6=" & (0 + EsbY).ToString & ".0" & "L7=" & (EsbX).ToString & ".0" & "L8=0" & "L13=" & (CurrentSheet.getLength + EsbX).ToString & ".0" & "L14=" & (EsbX).ToString & ".0" & "G77H9030")
+                sw.WriteLine("L6=" & (0 + EsbY).ToString & ".0" & "L7=" & (EsbX).ToString & ".0" & "L8=0" & "L13=" & (CurrentSheet.getLength + EsbY).ToString & ".0" & "L14=" & (EsbX).ToString & ".0" & "G77H9030")
             End If
             sw.WriteLine("ED0")
             sw.WriteLine("G59XYC")
