@@ -172,7 +172,7 @@ Public Class ConfAtOrders
 
     ''' <summary>
     ''' Same as Ordem_Set_Executing, but selects the header by its Codigo_Auto instead of by
-    ''' barcode.
+    ''' barcode, and keeps the Data_Inicio of an order that is already executing.
     ''' </summary>
     Private Function Ordem_Set_Executing_by_CodOP(ByVal CodOP As String)
 
@@ -192,7 +192,7 @@ Public Class ConfAtOrders
                 .CommandType = CommandType.Text
                 .CommandText = "UPDATE DOCUMENTO_CB " & _
                                "SET Executing = '1', " &
-                               "Data_Inicio = getdate() " &
+                               "Data_Inicio = CASE WHEN Executing = 1 THEN Data_Inicio ELSE getdate() END " &
                                "WHERE Codigo_Auto = @CodOP"
                 .Parameters.AddWithValue("@CodOP", CodOP.ToString)
                 .Connection = Connection
@@ -683,6 +683,7 @@ Public Class ConfAtOrders
         Catch ex As Exception
 
             MessageBoxEx.Show(" Erro ao confirmar linha. ", Application.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            Return 1
 
         Finally
 
@@ -777,12 +778,13 @@ Public Class ConfAtOrders
 
                 ' The loop bound comes from Conta_Linhas, not from the grid. Both queries must
                 ' return the same number of lines, or Rows(i) runs past the end of the grid.
+                Dim Falhou As Boolean = False
                 For i = 0 To contadorlinhas - 1
 
                     Dim cod As String = DOCUMENTO_LNDataGridView1.Rows(i).Cells("CBarras").Value.ToString
 
                     ' Barcodes read from the table are passed as stored, without adding asterisks.
-                    Confirmar_Linha(cod)
+                    If Confirmar_Linha(cod) <> 0 Then Falhou = True
 
                 Next
 
@@ -791,7 +793,7 @@ Public Class ConfAtOrders
                 ' the header, and only then is the order set ready.
                 Linhas_Set_Executing_False(CodOPAuto)
                 Ordem_Set_Executing_False(CodOPAuto)
-                Ordem_Set_Pronta(CodOPAuto)
+                If Not Falhou Then Ordem_Set_Pronta(CodOPAuto)
 
             End If
 
