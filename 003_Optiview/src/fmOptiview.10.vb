@@ -39,7 +39,7 @@ Partial Public Class fmOptiview
     Private Sub fmOptiview_ResizeBegin(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ResizeBegin
         Dim temp_control As Control
 
-        For Each temp_control In Me.Controls
+        For Each temp_control In Me.Controls.Cast(Of Control).ToList()
             ' The length check keeps Substring(0, 7) from throwing on names shorter than 7
             ' characters.
             If temp_control.Name.ToString.Length > 6 Then
@@ -47,6 +47,7 @@ Partial Public Class fmOptiview
                 ' them.
                 If temp_control.Name.ToString.Substring(0, 7).ToString = "GLabel_" Then
                     Me.Controls.RemoveByKey(temp_control.Name.ToString)
+                    temp_control.Dispose()
                     Application.DoEvents()
                 End If
             End If
@@ -105,7 +106,10 @@ Partial Public Class fmOptiview
         Dim B As New Bitmap(Me.Picture1.Width, Me.Picture1.Height)
         Dim g As Graphics = System.Drawing.Graphics.FromImage(B)
         g.Clear(Color.White)
+        g.Dispose()
+        Dim OldImage As Image = Me.Picture1.Image
         Me.Picture1.Image = B
+        If OldImage IsNot Nothing Then OldImage.Dispose()
 
         If My.Settings.Avanco_Chapa = True Then
             btnPrevious.Enabled = True
@@ -323,6 +327,7 @@ Partial Public Class fmOptiview
         Next
         Frmretalhos.LabelX2.Text = lblProduto.Text
         Frmretalhos.ShowDialog()
+        Frmretalhos.Dispose()
     End Sub
 
     Private Sub btnTerminar_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnTerminar.Click
@@ -370,6 +375,7 @@ Partial Public Class fmOptiview
             End With
             ' One connection serves every statement below. Each statement commits on its own, so
             ' an exception partway leaves the earlier updates in place and the form open.
+            Try
             MyConnection.Open()
             SQLCMD.ExecuteNonQuery()
 
@@ -500,6 +506,10 @@ Partial Public Class fmOptiview
                 End If
 
             Next
+
+            Finally
+                MyConnection.Dispose()
+            End Try
 
             Me.Close()
 
