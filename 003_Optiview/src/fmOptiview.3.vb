@@ -183,16 +183,15 @@ Partial Public Class fmOptiview
                 End If
             Else 'Máquina é a esquerda (1 Passe)
 
-                Left_Machine = False
+                Left_Machine = True
                 'O primeiro corte desta chapa já é o próximo
                 If Current_X = 0 Then
                     Current_X = Sheet_Info(Sheet_Number).getLength
                     Return Current_X
                 End If
 
-                ' For a left-side machine, any nonzero Current_X ends here with -1. Only the
-                ' Current_X = 0 case above gives a position.
-                Return -1
+                ' For a left-side machine, a nonzero Current_X goes on to the forward search
+                ' below.
             End If
         Else 'Chapa não está sendo cortada
             Return -1
