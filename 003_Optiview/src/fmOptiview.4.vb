@@ -125,10 +125,14 @@ Partial Public Class fmOptiview
                 inf_vidros(QuantLinhaVidros_Grid2).CodOP = Me.LOTES_LNDataGridView.Rows(i).Cells("Lotes_LN_Cod_OP").Value.ToString
                 inf_vidros(QuantLinhaVidros_Grid2).CodLinha = Me.LOTES_LNDataGridView.Rows(i).Cells("Lotes_LN_Cod_Linha").Value.ToString()
                 inf_vidros(QuantLinhaVidros_Grid2).CodForma = Me.LOTES_LNDataGridView.Rows(i).Cells("Lotes_LN_CodForma").Value
-                ' Reads whatever GridFormaLinha holds at this point and falls back to 0 when the
-                ' grid has no row or cell to read.
+                ' A line without a template gets 0. Otherwise the template just loaded into
+                ' GridFormaLinha is read, with 0 when the grid has no row or cell to read.
                 Try
-                    inf_vidros(QuantLinhaVidros_Grid2).codMolde = Me.GridFormaLinha.Rows(0).Cells(2).Value.ToString()
+                    If Me.LOTES_LNDataGridView.Rows(i).Cells("Lotes_LN_CodForma").Value = 0 Then
+                        inf_vidros(QuantLinhaVidros_Grid2).codMolde = 0
+                    Else
+                        inf_vidros(QuantLinhaVidros_Grid2).codMolde = Me.GridFormaLinha.Rows(0).Cells(2).Value.ToString()
+                    End If
                 Catch
                     inf_vidros(QuantLinhaVidros_Grid2).codMolde = 0
                 End Try
@@ -163,7 +167,7 @@ Partial Public Class fmOptiview
         ' is never filled.
         Me.GridFormaLinha.Rows.Add()
 
-        For i = 0 To QuantLinhaVidros
+        For i = 0 To QuantLinhaVidros - 1
             Me.GridFormaLinha.Rows.Add()
             Me.GridFormaLinha.Rows(i + 1).Cells(0).Value = Lpedidos(i).Linha
             Me.GridFormaLinha.Rows(i + 1).Cells(2).Value = Lpedidos(i).TipoMolde
