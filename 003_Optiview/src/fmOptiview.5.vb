@@ -94,7 +94,11 @@ Partial Public Class fmOptiview
                 If String.Compare(Me.Controls(cont_lines).Name.ToString.Substring(0, 7), "GLabel_") = 0 Then
 
                     'Elimino a Label
-                    Me.Controls.Remove(Me.Controls(cont_lines))
+                    Dim old_label As Control = Me.Controls(cont_lines)
+                    Dim old_font As Font = old_label.Font
+                    Me.Controls.Remove(old_label)
+                    old_label.Dispose()
+                    If old_font IsNot Me.Font Then old_font.Dispose()
 
                     'Da mesma forma como foi removido 1 elemento do total , não incremento +1 para ir testar o próximo
                     'mas que agora já é o elemento seguinte
@@ -156,7 +160,7 @@ Partial Public Class fmOptiview
         If escala > escala_Altura Then escala = escala_Altura
         If escala > escala_Largura Then escala = escala_Largura
 
-        lblLenxWid.Text = (Piece_Length + Sheet.getEsbY()) & " x " & (Piece_Width + Sheet.getEsbY())
+        lblLenxWid.Text = (Piece_Length + Sheet.getEsbY()) & " x " & (Piece_Width + Sheet.getEsbX())
 
         ' The sheet outline is drawn at the origin, scaled with the same factor as everything
         ' else.
@@ -288,6 +292,7 @@ Partial Public Class fmOptiview
                         Drawing2D.LinearGradientBrush(Rect_Molde_Off, Color.WhiteSmoke, Color.DarkBlue, Drawing2D.LinearGradientMode.Vertical)
 
                     g.FillRectangle(Myb_Molde_Off, Rect_Molde_Off)
+                    Myb_Molde_Off.Dispose()
 
                 End If
 
@@ -324,10 +329,12 @@ Partial Public Class fmOptiview
 
             fntc = Math.Round((fntcVBig + fntsVBig) / 2, 0, MidpointRounding.AwayFromZero)
             fnts = Math.Round((fntcVSmall + fntsVSmall) / 2, 0, MidpointRounding.AwayFromZero)
+            If fntc < 1 Then fntc = 1
+            If fnts < 1 Then fnts = 1
 
             Dim name_font_Big, name_font_small As Font
-            ' Font needs a size above zero. A piece whose drawn width plus length is under about
-            ' 14 px rounds the regular size to 0 and this line throws.
+            ' Font needs a size above zero, so both sizes are kept at 1 or more for very small
+            ' pieces.
             name_font_Big = New Font(letra, fntc, FontStyle.Bold)
             name_font_small = New Font(letra, fnts, FontStyle.Regular)
 
@@ -357,9 +364,15 @@ Partial Public Class fmOptiview
                     Me.Controls.Add(ContadorMolde)
 
                     ContadorMolde.BringToFront()
+                Else
+                    ContadorMolde.Dispose()
+                    name_font_Big.Dispose()
                 End If
 
+            Else
+                name_font_Big.Dispose()
             End If
+            name_font_small.Dispose()
 
 
             If tx >= CInt(Previous_X * escala) And bx <= CInt(Current_X * escala) Then
@@ -895,6 +908,7 @@ Partial Public Class fmOptiview
                         Drawing2D.LinearGradientBrush(Rect_Wst_Off, Color.LightGray, Color.DimGray, Drawing2D.LinearGradientMode.Vertical)
 
                     g.FillRectangle(Myb_Wst_Off, Rect_Wst_Off)
+                    Myb_Wst_Off.Dispose()
 
                 End If
 
@@ -1073,8 +1087,10 @@ Partial Public Class fmOptiview
                         fntcVSmall1 = 9 * Length_Object / 119.750000536442
 
                         fnts1 = Math.Round((fntsVBig1 + fntcVBig1) / 2, 0, MidpointRounding.AwayFromZero)
+                        If fnts1 < 1 Then fnts1 = 1
 
                         fntc1 = Math.Round((fntsVSmall1 + fntcVSmall1) / 2, 0, MidpointRounding.AwayFromZero)
+                        If fntc1 < 1 Then fntc1 = 1
 
                         Dim name_font_Big1, name_font_small1 As Font
                         name_font_Big1 = New Font(letra2, fnts1, FontStyle.Bold)
@@ -1186,8 +1202,10 @@ Partial Public Class fmOptiview
                                 fntcVSmall2 = 12 * real_length_X / 119.750000536442
 
                                 fnts3 = Math.Round((fntsVBig2 + fntcVBig2) / 2, 0, MidpointRounding.AwayFromZero)
+                                If fnts3 < 1 Then fnts3 = 1
 
                                 fntc3 = Math.Round((fntsVSmall2 + fntcVSmall2) / 2, 0, MidpointRounding.AwayFromZero)
+                                If fntc3 < 1 Then fntc3 = 1
 
                                 Dim name_font_X_Big3, name_font_X_small3 As Font
 
@@ -1263,8 +1281,10 @@ Partial Public Class fmOptiview
                                     fntcVSmall4 = 12 * real_length_number_X / 119.750000536442
 
                                     fnts5 = Math.Round((fntsVBig4 + fntcVBig4) / 2, 0, MidpointRounding.AwayFromZero)
+                                    If fnts5 < 1 Then fnts5 = 1
 
                                     fntc5 = Math.Round((fntsVSmall4 + fntcVSmall4) / 2, 0, MidpointRounding.AwayFromZero)
+                                    If fntc5 < 1 Then fntc5 = 1
 
                                     Dim name_font_X_Big5, name_font_X_small5 As Font
 
@@ -1314,7 +1334,13 @@ Partial Public Class fmOptiview
 
         ' The bitmap is shown only once everything is drawn, so the picture never shows a
         ' half-drawn plan.
+        Mypen_red.Dispose()
+        Mypen_white.Dispose()
+        g.Dispose()
+
+        Dim old_pic As Image = Picture1.Image
         Picture1.Image = pic
+        If old_pic IsNot Nothing Then old_pic.Dispose()
 
         ' curentSheet counts from 0, so the first of five sheets reads "1/5".
         lblchapa.Text = (curentSheet + 1).ToString & "/" & NoUsedSheets.ToString
