@@ -63,7 +63,11 @@ Partial Public Class fmOptiview
       Dim fJaRemoveu As Boolean = False
       If Me.Controls(i).Name.Length > 6 Then
         If String.Compare(Me.Controls(i).Name.ToString.Substring(0, 7), "GLabel_") = 0 Then
-          Me.Controls.Remove(Me.Controls(i))
+          Dim old_label As Control = Me.Controls(i)
+          Dim old_font As Font = old_label.Font
+          Me.Controls.Remove(old_label)
+          old_label.Dispose()
+          If old_font IsNot Me.Font Then old_font.Dispose()
         Else
           i = i + 1
           fJaRemoveu = True
@@ -111,7 +115,7 @@ Partial Public Class fmOptiview
     If (scale > y_scale) Then scale = y_scale
     If (scale > x_scale) Then scale = x_scale
 
-    Me.lblLenxWid.Text = (length + Sheet.getEsbY) & " x " & (width + Sheet.getEsbY)
+    Me.lblLenxWid.Text = (length + Sheet.getEsbY) & " x " & (width + Sheet.getEsbX)
 
     grfx.DrawRectangle(myPen, 0, 0, length * scale, width * scale)
     Dim noCuttings As Integer = Sheet.getNoCuttings
@@ -218,6 +222,7 @@ Partial Public Class fmOptiview
         Dim objLinearGradientBrushVertical As System.Drawing.Brush
         objLinearGradientBrushVertical = New System.Drawing.Drawing2D.LinearGradientBrush(rectangle, Cor_Vidro_Inicio, Cor_Vidro_Fim, Drawing2D.LinearGradientMode.Vertical)
         grfx.FillRectangle(objLinearGradientBrushVertical, rectangle)
+        objLinearGradientBrushVertical.Dispose()
       End If
 
       text_size = grfx.MeasureString(i.ToString, fnt)
@@ -239,6 +244,8 @@ Partial Public Class fmOptiview
 
       font_size = Math.Round(((font_height) + (font_width)) / 2, 0, MidpointRounding.AwayFromZero)
       Font2_size = Math.Round(((x_font_height) + (x_font_width)) / 2, 0, MidpointRounding.AwayFromZero)
+      If font_size < 1 Then font_size = 1
+      If Font2_size < 1 Then Font2_size = 1
 
       font1 = New Font(font1Name, font_size, FontStyle.Bold)
       font2 = New Font(font1Name, Font2_size, FontStyle.Regular)
@@ -264,6 +271,7 @@ Partial Public Class fmOptiview
 
         text_size = grfx.MeasureString(Temp_string, Temp_FontQtd)
         grfx.DrawString(Temp_string, Temp_FontQtd, Brushes.DarkBlue, tx, (by - text_size.Height))
+        Temp_FontQtd.Dispose()
       End If
 
       If MostraFimPedido Then
@@ -290,6 +298,7 @@ Partial Public Class fmOptiview
         Else
           grfx.DrawString(Temp_string, Temp_FontFimPedido, Brushes.DarkBlue, (bx - text_size.Width) + 5, by - (text_size.Height / 2))
         End If
+        Temp_FontFimPedido.Dispose()
       End If
 
       ' Each shaped piece adds two File_Linhas_Dat entries: the first with P_X and P_Y set to
@@ -996,6 +1005,8 @@ Partial Public Class fmOptiview
 
         End Select
       End If
+      font1.Dispose()
+      font2.Dispose()
     Next
 
     ' Draw the wastes.
@@ -1047,6 +1058,7 @@ Partial Public Class fmOptiview
           brush_retalhos = brush_retalhos1
         End If
         grfx.FillRectangle(brush_retalhos, rectangle_retalho)
+        brush_retalhos.Dispose()
       End If
 
       tx = waste.getTx
@@ -1184,8 +1196,10 @@ Partial Public Class fmOptiview
             Dim font1150_width As Double = 9 * LARGURA_RECIBO_X / 119.750000536442
 
             Dim font_v1 As Integer = Math.Round(((font1100_height) + (font1100_width)) / 2, 0, MidpointRounding.AwayFromZero)
+            If font_v1 < 1 Then font_v1 = 1
 
             Dim font_v2 As Integer = Math.Round(((font1150_height) + (font1150_width)) / 2, 0, MidpointRounding.AwayFromZero)
+            If font_v2 < 1 Then font_v2 = 1
 
             Dim font1_25 As Font = New Font(fontvariavel, font_v1, FontStyle.Bold)
             Dim font2_25 As Font = New Font(fontvariavel, font_v2, FontStyle.Regular)
@@ -1259,7 +1273,9 @@ Partial Public Class fmOptiview
                 Dim font1s150_width As Double = 12 * LARGURAs_RECIBO_X / 119.750000536442
 
                 Dim font_v1s As Integer = Math.Round(((font1s100_height) + (font1s100_width)) / 2, 0, MidpointRounding.AwayFromZero)
+                If font_v1s < 1 Then font_v1s = 1
                 Dim font_v2s As Integer = Math.Round(((font1s150_height) + (font1s150_width)) / 2, 0, MidpointRounding.AwayFromZero)
+                If font_v2s < 1 Then font_v2s = 1
 
 
                 Dim font1_s_5 As Font = New Font(fontvariaveLs, font_v1s, FontStyle.Bold)
@@ -1298,7 +1314,9 @@ Partial Public Class fmOptiview
                   Dim font1150_width_s As Double = 12 * LARGURA_RECIBO_X_s / 119.750000536442
 
                   Dim font_v1_s As Integer = Math.Round(((font1100_height_s) + (font1100_width_s)) / 2, 0, MidpointRounding.AwayFromZero)
+                  If font_v1_s < 1 Then font_v1_s = 1
                   Dim font_v2_s As Integer = Math.Round(((font1150_height_s) + (font1150_width_s)) / 2, 0, MidpointRounding.AwayFromZero)
+                  If font_v2_s < 1 Then font_v2_s = 1
 
                   Dim font_1s As Font = New Font(fontvariavel_s, font_v1_s, FontStyle.Bold)
                   Dim font_2s As Font = New Font(fontvariavel_s, font_v2_s, FontStyle.Regular)
@@ -1325,8 +1343,14 @@ Partial Public Class fmOptiview
     Next
 
     ' Show the Graphics.
+    myPenx.Dispose()
+    fnt.Dispose()
+    fnt2.Dispose()
+    grfx.Dispose()
 
+    Dim old_bmp As Image = Picture1.Image
     Picture1.Image = bmp
+    If old_bmp IsNot Nothing Then old_bmp.Dispose()
     ' The labels are form controls, and sending the picture back keeps them above it.
     Me.Picture1.SendToBack()
 
