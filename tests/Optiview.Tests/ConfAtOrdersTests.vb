@@ -128,6 +128,11 @@ Public Class ConfAtOrdersTests
                                    Assert.Equal({"0 1", "0 1"}, {Flags(db, "DOCUMENTO_LN", "Codigo_Auto", 5), Flags(db, "DOCUMENTO_CB", "Codigo_Auto", 4)})
                                    Assert.Equal(Date.Today, CDate(db.Scalar("SELECT Data_Inicio FROM DOCUMENTO_CB WHERE Codigo_Auto = 4")).Date)
                                    Assert.Equal({"True", "True"}, Column(f.ORDEM_PROD_CBDataGridView, "Ex"))
+
+                                   ' A further line of an order already executing keeps the order's start.
+                                   db.Execute("UPDATE DOCUMENTO_CB SET Data_Inicio = '2026-12-01 08:00:00' WHERE Codigo_Auto = 1")
+                                   Scan(f.txtExecCodigo, "L3001-2")
+                                   Assert.Equal(#12/1/2026 8:00:00 AM#, CDate(db.Scalar("SELECT Data_Inicio FROM DOCUMENTO_CB WHERE Codigo_Auto = 1")))
                                End Sub)
         End Using
     End Sub

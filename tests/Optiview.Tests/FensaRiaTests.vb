@@ -113,6 +113,10 @@ Public Class FensaRiaTests
                            "L6=0.0L7=0.0L8=0L13=2000.0L14=0.0G77H9030"})
         expected.AddRange(SyncroEnd)
         Assert.Equal(expected, lines)
+
+        ' With unequal trims the last trim line still ends at the sheet's length, shifted by EsbY.
+        lines = Export(Sub(f) f.Bavelloni_Syncro("1/1", folder, CodLote, 1, 4, "FLOAT4"), Exporter(Sheet(0, 10, 15)), "123.opt")
+        Assert.Equal("L6=15.0L7=10.0L8=0L13=2015.0L14=10.0G77H9030", lines(lines.Length - 5))
     End Sub
 
     <Fact>
@@ -139,6 +143,10 @@ Public Class FensaRiaTests
                            "L6=515.0L7=400.0L8=0L13=2015.0L14=400.0G77H9030"})
         expected.AddRange(SyncroEnd)
         Assert.Equal(expected, lines)
+
+        ' With unequal trims the last trim line still ends at the sheet's length, shifted by EsbY.
+        lines = Export(Sub(f) f.Bavelloni_REV372PR("1/1", folder, CodLote, 1, 12, "FLOAT4"), Exporter(Sheet(0, 10, 15)), "123.opt")
+        Assert.Equal("L6=15.0L7=10.0L8=0L13=2015.0L14=10.0G77H9030", lines(lines.Length - 5))
     End Sub
 
     <Fact>

@@ -122,6 +122,34 @@ Public Class OptiviewTests
         End Using
     End Sub
 
+    ' Sheet 2 made to hold a 20 x 10 piece, a few pixels across, and trims of 60 along X (EsbY) but
+    ' 10 along Y (EsbX): both ways of moving draw it, with its full size 3210 x 2200.
+    <Theory>
+    <InlineData(True)>
+    <InlineData(False)>
+    Public Sub TinyPieceAndUnequalTrims_SheetStillDraws(avancoChapa As Boolean)
+        Using db As New StandIn("Lote.sql")
+            db.Execute("UPDATE Piece SET BottomX = 20, BottomY = 10 WHERE ID_Piece = 4")
+            db.Execute("UPDATE SheetInfo SET EsbX = 10 WHERE ID_Sheet_Info = 2")
+            Options(avancoChapa, "False")
+            UiThread.Run(Sub()
+                             Using form As New Optiview.fmOptiview("1")
+                                 form.Show()
+                                 While form.lblchapa.Text <> "2/2"
+                                     form.btnNext.PerformClick()
+                                 End While
+                                 Assert.Equal("3210 x 2200", form.lblLenxWid.Text)
+                                 If Not avancoChapa Then
+                                     ' The next step shows the sheet by its cuts (Draw_X_Em_X).
+                                     form.btnNext.PerformClick()
+                                     Assert.Equal("3210 x 2200", form.lblLenxWid.Text)
+                                 End If
+                                 form.Close()
+                             End Using
+                         End Sub)
+        End Using
+    End Sub
+
     ' Line G-0012-1/1 has three plain pieces, two on sheet 1 and one on sheet 2; the shaped piece
     ' of G-0013-1 is not counted.
     <Fact>
