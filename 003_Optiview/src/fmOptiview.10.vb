@@ -353,8 +353,7 @@ Partial Public Class fmOptiview
 
             'ACTUALIZAÇÃO DO ESTADO DOS CORTES--------------------------------
             With SQLCMD
-                ' 1 is CommandType.Text.
-                .CommandType = 1
+                .CommandType = CommandType.Text
                 ' The same "ready" update runs on each of the three work tables. It only touches
                 ' the 'CORTE' step of lines that belong to this lot.
                 .CommandText = "UPDATE DOCUMENTO_WORK_LN " & _
@@ -380,7 +379,7 @@ Partial Public Class fmOptiview
             SQLCMD.ExecuteNonQuery()
 
             With SQLCMD
-                .CommandType = 1
+                .CommandType = CommandType.Text
                 .CommandText = "UPDATE DOCUMENTO_WORK_LN_2 " & _
                                 "SET Pronto = 1 " & _
                                 "WHERE CODLINHADOCUMENTO IN " & _
@@ -397,7 +396,7 @@ Partial Public Class fmOptiview
             SQLCMD.ExecuteNonQuery()
 
             With SQLCMD
-                .CommandType = 1
+                .CommandType = CommandType.Text
                 .CommandText = "UPDATE DOCUMENTO_WORK_LN_3 " & _
                                 "SET Pronto = 1 " & _
                                 "WHERE CODLINHADOCUMENTO IN " & _
@@ -416,7 +415,7 @@ Partial Public Class fmOptiview
             'ACTUALIZAÇÃO DO ESTADO DAS PEÇAS---------------------------------
             For i As Integer = 0 To (LOTES_LNDataGridView.RowCount - 1)
                 With SQLCMD
-                    .CommandType = 1
+                    .CommandType = CommandType.Text
                     .CommandText = "UPDATE DOCUMENTO_CB " & _
                                     "SET DATA_INICIO = GETDATE(), " & _
                                     "EXECUTING = 1 " & _
@@ -428,7 +427,7 @@ Partial Public Class fmOptiview
                 SQLCMD.ExecuteNonQuery()
 
                 With SQLCMD
-                    .CommandType = 1
+                    .CommandType = CommandType.Text
                     ' Lines with TPPROD 'PC' are left unflagged.
                     .CommandText = "UPDATE DOCUMENTO_LN " & _
                                     "SET EXECUTING = 1 WHERE TPPROD <> 'PC' AND " & _
@@ -444,7 +443,7 @@ Partial Public Class fmOptiview
 
             'ACTUALIZAR O ESTADO DO LOTE
             With SQLCMD
-                .CommandType = 1
+                .CommandType = CommandType.Text
                 .CommandText = "UPDATE LOTES_CB " & _
                                 "SET  Cortado = 1 " & _
                                 "WHERE Cod_Lote = @CodLote "
@@ -457,7 +456,7 @@ Partial Public Class fmOptiview
             'ACTUALIZAÇÃO DO STOCK INDICADOR-----------------------------------------------------------------------------------
             For i As Integer = 0 To (NoUsedSheets - 1)
                 With SQLCMD
-                    .CommandType = 1
+                    .CommandType = CommandType.Text
                     ' Stock rows store the full sheet size: Med_y is getWidth plus getEsbX and
                     ' Med_x is getLength plus getEsbY. For example, getLength 3150 with getEsbY 60
                     ' matches Med_x 3210. Every used sheet subtracts one, so three sheets of the
@@ -479,7 +478,7 @@ Partial Public Class fmOptiview
                 ' when the lot's supplier code parses above zero.
                 If Val(CodFornecedorVidro) > 0 Then
                     With SQLCMD
-                        .CommandType = 1
+                        .CommandType = CommandType.Text
                         .CommandText = "SELECT dbo.PRODUTOS_FORNECEDORES.CodAuto " & _
                                             "FROM dbo.PRODUTOS INNER JOIN " & _
                                             "dbo.PRODUTOS_FORNECEDORES ON dbo.PRODUTOS.Cod_Auto = dbo.PRODUTOS_FORNECEDORES.CodPrdAuto " & _
@@ -495,7 +494,7 @@ Partial Public Class fmOptiview
                     Chapa = SQLCMD.ExecuteScalar()
 
                     With SQLCMD
-                        .CommandType = 1
+                        .CommandType = CommandType.Text
                         .CommandText = "update PRODUTOS_FORNECEDORES set " & _
                                         "Stock = Stock - 1 " & _
                                         "WHERE CodAuto = " & "'" & CStr(Chapa) & "'"
