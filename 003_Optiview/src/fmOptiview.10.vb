@@ -590,7 +590,7 @@ Partial Public Class fmOptiview
             If Indice > UBound(InfoLinhasVidros) Then ReDim Preserve InfoLinhasVidros(Indice)
             ReDim InfoLinhasVidros(Indice).ActualTotal(SheetInfo_Array(s).getNoPieces)
             ReDim InfoLinhasVidros(Indice).InicioFim(SheetInfo_Array(s).getNoPieces)
-            Teste(SheetInfo_Array(s))
+            Preenche_Quantidades(SheetInfo_Array(s))
         Next
 
         Configura_Botoes(My.Settings.Avanco_Chapa)

@@ -69,18 +69,18 @@ Partial Public Class fmOptiview
     ''' <summary>
     ''' Each MostrarQTD call advances a counter, so piece order decides which label each piece gets.
     ''' </summary>
-    Private Sub Teste(ByVal Sheet As FensaRia.SheetInfo)
-        'Loop through all cuts on current sheet.
+    Private Sub Preenche_Quantidades(ByVal Sheet As FensaRia.SheetInfo)
+        'Loop through all pieces on current sheet.
         For i = 0 To Sheet.getNoPieces() - 1
             Dim peca As FensaRia.Piece
-            Dim cutID As Integer
-            Dim dim1 As String
+            Dim pecaID As Integer
+            Dim Quantidade As String
 
             peca = Sheet.getUsed(i)
-            cutID = peca.getExternalID()
-            dim1 = MostrarQTD(cutID)
+            pecaID = peca.getExternalID()
+            Quantidade = MostrarQTD(pecaID)
             Dim k As Integer = Sheet.getSheetIndex
-            InfoLinhasVidros(k).ActualTotal(i) = dim1
+            InfoLinhasVidros(k).ActualTotal(i) = Quantidade
 
         Next
 
