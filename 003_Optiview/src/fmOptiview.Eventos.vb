@@ -375,136 +375,136 @@ Partial Public Class fmOptiview
             ' One connection serves every statement below. Each statement commits on its own, so
             ' an exception partway leaves the earlier updates in place and the form open.
             Try
-            MyConnection.Open()
-            SQLCMD.ExecuteNonQuery()
+                MyConnection.Open()
+                SQLCMD.ExecuteNonQuery()
 
-            With SQLCMD
-                .CommandType = CommandType.Text
-                .CommandText = "UPDATE DOCUMENTO_WORK_LN_2 " & _
-                                "SET Pronto = 1 " & _
-                                "WHERE CODLINHADOCUMENTO IN " & _
-                                "(SELECT DISTINCT dbo.DOCUMENTO_LN.Codigo_Auto " & _
-                                "FROM dbo.DOCUMENTO_LN INNER JOIN " & _
-                                "dbo.DOCUMENTO_CB ON dbo.DOCUMENTO_LN.Codigo = dbo.DOCUMENTO_CB.Codigo_Auto INNER JOIN " & _
-                                "dbo.LOTES_LN ON dbo.DOCUMENTO_CB.Codigo = dbo.LOTES_LN.Cod_OP AND " & _
-                                "dbo.DOCUMENTO_LN.Linha = dbo.LOTES_LN.Cod_Linha " & _
-                                "WHERE (dbo.LOTES_LN.Cod_Lote = @CodLote )) AND CodWork = 'CORTE'"
-                .Parameters.Clear()
-                .Parameters.AddWithValue("@CodLote", CodLote & "")
-                .Connection = MyConnection
-            End With
-            SQLCMD.ExecuteNonQuery()
-
-            With SQLCMD
-                .CommandType = CommandType.Text
-                .CommandText = "UPDATE DOCUMENTO_WORK_LN_3 " & _
-                                "SET Pronto = 1 " & _
-                                "WHERE CODLINHADOCUMENTO IN " & _
-                                "(SELECT DISTINCT dbo.DOCUMENTO_LN.Codigo_Auto " & _
-                                "FROM dbo.DOCUMENTO_LN INNER JOIN " & _
-                                "dbo.DOCUMENTO_CB ON dbo.DOCUMENTO_LN.Codigo = dbo.DOCUMENTO_CB.Codigo_Auto INNER JOIN " & _
-                                "dbo.LOTES_LN ON dbo.DOCUMENTO_CB.Codigo = dbo.LOTES_LN.Cod_OP AND " & _
-                                "dbo.DOCUMENTO_LN.Linha = dbo.LOTES_LN.Cod_Linha " & _
-                                "WHERE (dbo.LOTES_LN.Cod_Lote = @CodLote )) AND CodWork = 'CORTE'"
-                .Parameters.Clear()
-                .Parameters.AddWithValue("@CodLote", CodLote & "")
-                .Connection = MyConnection
-            End With
-            SQLCMD.ExecuteNonQuery()
-
-            'ACTUALIZAÇÃO DO ESTADO DAS PEÇAS---------------------------------
-            For i As Integer = 0 To (LOTES_LNDataGridView.RowCount - 1)
                 With SQLCMD
                     .CommandType = CommandType.Text
-                    .CommandText = "UPDATE DOCUMENTO_CB " & _
-                                    "SET DATA_INICIO = GETDATE(), " & _
-                                    "EXECUTING = 1 " & _
-                                    "WHERE CODIGO = @Codigo"
+                    .CommandText = "UPDATE DOCUMENTO_WORK_LN_2 " & _
+                                    "SET Pronto = 1 " & _
+                                    "WHERE CODLINHADOCUMENTO IN " & _
+                                    "(SELECT DISTINCT dbo.DOCUMENTO_LN.Codigo_Auto " & _
+                                    "FROM dbo.DOCUMENTO_LN INNER JOIN " & _
+                                    "dbo.DOCUMENTO_CB ON dbo.DOCUMENTO_LN.Codigo = dbo.DOCUMENTO_CB.Codigo_Auto INNER JOIN " & _
+                                    "dbo.LOTES_LN ON dbo.DOCUMENTO_CB.Codigo = dbo.LOTES_LN.Cod_OP AND " & _
+                                    "dbo.DOCUMENTO_LN.Linha = dbo.LOTES_LN.Cod_Linha " & _
+                                    "WHERE (dbo.LOTES_LN.Cod_Lote = @CodLote )) AND CodWork = 'CORTE'"
                     .Parameters.Clear()
-                    .Parameters.AddWithValue("@Codigo", LOTES_LNDataGridView.Rows.Item(i).Cells(2).Value & "")
+                    .Parameters.AddWithValue("@CodLote", CodLote & "")
                     .Connection = MyConnection
                 End With
                 SQLCMD.ExecuteNonQuery()
 
                 With SQLCMD
                     .CommandType = CommandType.Text
-                    ' Lines with TPPROD 'PC' are left unflagged.
-                    .CommandText = "UPDATE DOCUMENTO_LN " & _
-                                    "SET EXECUTING = 1 WHERE TPPROD <> 'PC' AND " & _
-                                    "CODIGO IN " & _
-                                    "(SELECT CODIGO_AUTO FROM DOCUMENTO_CB " & _
-                                    "WHERE CODIGO = @Codigo)"
+                    .CommandText = "UPDATE DOCUMENTO_WORK_LN_3 " & _
+                                    "SET Pronto = 1 " & _
+                                    "WHERE CODLINHADOCUMENTO IN " & _
+                                    "(SELECT DISTINCT dbo.DOCUMENTO_LN.Codigo_Auto " & _
+                                    "FROM dbo.DOCUMENTO_LN INNER JOIN " & _
+                                    "dbo.DOCUMENTO_CB ON dbo.DOCUMENTO_LN.Codigo = dbo.DOCUMENTO_CB.Codigo_Auto INNER JOIN " & _
+                                    "dbo.LOTES_LN ON dbo.DOCUMENTO_CB.Codigo = dbo.LOTES_LN.Cod_OP AND " & _
+                                    "dbo.DOCUMENTO_LN.Linha = dbo.LOTES_LN.Cod_Linha " & _
+                                    "WHERE (dbo.LOTES_LN.Cod_Lote = @CodLote )) AND CodWork = 'CORTE'"
                     .Parameters.Clear()
-                    .Parameters.AddWithValue("@Codigo", LOTES_LNDataGridView.Rows.Item(i).Cells(2).Value & "")
-                    .Connection = MyConnection
-                End With
-                SQLCMD.ExecuteNonQuery()
-            Next
-
-            'ACTUALIZAR O ESTADO DO LOTE
-            With SQLCMD
-                .CommandType = CommandType.Text
-                .CommandText = "UPDATE LOTES_CB " & _
-                                "SET  Cortado = 1 " & _
-                                "WHERE Cod_Lote = @CodLote "
-                .Parameters.Clear()
-                .Parameters.AddWithValue("@CodLote", CodLote & "")
-                .Connection = MyConnection
-            End With
-            SQLCMD.ExecuteNonQuery()
-
-            'ACTUALIZAÇÃO DO STOCK INDICADOR-----------------------------------------------------------------------------------
-            For i As Integer = 0 To (NoUsedSheets - 1)
-                With SQLCMD
-                    .CommandType = CommandType.Text
-                    ' Stock rows store the full sheet size: Med_y is getWidth plus getEsbX and
-                    ' Med_x is getLength plus getEsbY. For example, getLength 3150 with getEsbY 60
-                    ' matches Med_x 3210. Every used sheet subtracts one, so three sheets of the
-                    ' same size subtract three.
-                    .CommandText = "update PRODUTOS set " & _
-                                    "existencias = existencias - 1, " & _
-                                    "existen_dispon = existen_dispon - 1 " & _
-                                    "WHERE armazem = 'Armazém Chapa' and " & _
-                                    "(Codigo = @Codigo) AND " & _
-                                    "(Med_y = " & SheetInfo_Array(i).getWidth + SheetInfo_Array(i).getEsbX & ") AND (Med_x = " & SheetInfo_Array(i).getLength + SheetInfo_Array(i).getEsbY & ")"
-                    .Parameters.Clear()
-                    .Parameters.AddWithValue("@Codigo", lblProduto.Text & "")
+                    .Parameters.AddWithValue("@CodLote", CodLote & "")
                     .Connection = MyConnection
                 End With
                 SQLCMD.ExecuteNonQuery()
 
-                Dim CodFornecedorVidro As String = Get_CodForLote(CodeLoteV)
-                ' Val gives 0 for an empty or non-numeric code. Supplier stock is only touched
-                ' when the lot's supplier code parses above zero.
-                If Val(CodFornecedorVidro) > 0 Then
+                'ACTUALIZAÇÃO DO ESTADO DAS PEÇAS---------------------------------
+                For i As Integer = 0 To (LOTES_LNDataGridView.RowCount - 1)
                     With SQLCMD
                         .CommandType = CommandType.Text
-                        .CommandText = "SELECT dbo.PRODUTOS_FORNECEDORES.CodAuto " & _
-                                            "FROM dbo.PRODUTOS INNER JOIN " & _
-                                            "dbo.PRODUTOS_FORNECEDORES ON dbo.PRODUTOS.Cod_Auto = dbo.PRODUTOS_FORNECEDORES.CodPrdAuto " & _
-                                            "WHERE (dbo.PRODUTOS_FORNECEDORES.CodFornecedor = @CodFornecedor) AND (dbo.PRODUTOS_FORNECEDORES.CodProduto = @Codigo) AND " & _
-                                            "(dbo.PRODUTOS.Med_X = " & SheetInfo_Array(i).getLength + SheetInfo_Array(i).getEsbY & ") AND (dbo.PRODUTOS.Med_Y = " & SheetInfo_Array(i).getWidth + SheetInfo_Array(i).getEsbX & ")"
+                        .CommandText = "UPDATE DOCUMENTO_CB " & _
+                                        "SET DATA_INICIO = GETDATE(), " & _
+                                        "EXECUTING = 1 " & _
+                                        "WHERE CODIGO = @Codigo"
                         .Parameters.Clear()
-                        .Parameters.AddWithValue("@CodFornecedor", CodFornecedorVidro & "")
-                        .Parameters.AddWithValue("@Codigo", lblProduto.Text & "")
-                        .Connection = MyConnection
-                    End With
-                    ' Picks the supplier-product row matching this product, supplier and full
-                    ' sheet size, with the same size sums as the stock update above.
-                    Chapa = SQLCMD.ExecuteScalar()
-
-                    With SQLCMD
-                        .CommandType = CommandType.Text
-                        .CommandText = "update PRODUTOS_FORNECEDORES set " & _
-                                        "Stock = Stock - 1 " & _
-                                        "WHERE CodAuto = " & "'" & CStr(Chapa) & "'"
-                        .Parameters.Clear()
+                        .Parameters.AddWithValue("@Codigo", LOTES_LNDataGridView.Rows.Item(i).Cells(2).Value & "")
                         .Connection = MyConnection
                     End With
                     SQLCMD.ExecuteNonQuery()
-                End If
 
-            Next
+                    With SQLCMD
+                        .CommandType = CommandType.Text
+                        ' Lines with TPPROD 'PC' are left unflagged.
+                        .CommandText = "UPDATE DOCUMENTO_LN " & _
+                                        "SET EXECUTING = 1 WHERE TPPROD <> 'PC' AND " & _
+                                        "CODIGO IN " & _
+                                        "(SELECT CODIGO_AUTO FROM DOCUMENTO_CB " & _
+                                        "WHERE CODIGO = @Codigo)"
+                        .Parameters.Clear()
+                        .Parameters.AddWithValue("@Codigo", LOTES_LNDataGridView.Rows.Item(i).Cells(2).Value & "")
+                        .Connection = MyConnection
+                    End With
+                    SQLCMD.ExecuteNonQuery()
+                Next
+
+                'ACTUALIZAR O ESTADO DO LOTE
+                With SQLCMD
+                    .CommandType = CommandType.Text
+                    .CommandText = "UPDATE LOTES_CB " & _
+                                    "SET  Cortado = 1 " & _
+                                    "WHERE Cod_Lote = @CodLote "
+                    .Parameters.Clear()
+                    .Parameters.AddWithValue("@CodLote", CodLote & "")
+                    .Connection = MyConnection
+                End With
+                SQLCMD.ExecuteNonQuery()
+
+                'ACTUALIZAÇÃO DO STOCK INDICADOR-----------------------------------------------------------------------------------
+                For i As Integer = 0 To (NoUsedSheets - 1)
+                    With SQLCMD
+                        .CommandType = CommandType.Text
+                        ' Stock rows store the full sheet size: Med_y is getWidth plus getEsbX and
+                        ' Med_x is getLength plus getEsbY. For example, getLength 3150 with getEsbY 60
+                        ' matches Med_x 3210. Every used sheet subtracts one, so three sheets of the
+                        ' same size subtract three.
+                        .CommandText = "update PRODUTOS set " & _
+                                        "existencias = existencias - 1, " & _
+                                        "existen_dispon = existen_dispon - 1 " & _
+                                        "WHERE armazem = 'Armazém Chapa' and " & _
+                                        "(Codigo = @Codigo) AND " & _
+                                        "(Med_y = " & SheetInfo_Array(i).getWidth + SheetInfo_Array(i).getEsbX & ") AND (Med_x = " & SheetInfo_Array(i).getLength + SheetInfo_Array(i).getEsbY & ")"
+                        .Parameters.Clear()
+                        .Parameters.AddWithValue("@Codigo", lblProduto.Text & "")
+                        .Connection = MyConnection
+                    End With
+                    SQLCMD.ExecuteNonQuery()
+
+                    Dim CodFornecedorVidro As String = Get_CodForLote(CodeLoteV)
+                    ' Val gives 0 for an empty or non-numeric code. Supplier stock is only touched
+                    ' when the lot's supplier code parses above zero.
+                    If Val(CodFornecedorVidro) > 0 Then
+                        With SQLCMD
+                            .CommandType = CommandType.Text
+                            .CommandText = "SELECT dbo.PRODUTOS_FORNECEDORES.CodAuto " & _
+                                                "FROM dbo.PRODUTOS INNER JOIN " & _
+                                                "dbo.PRODUTOS_FORNECEDORES ON dbo.PRODUTOS.Cod_Auto = dbo.PRODUTOS_FORNECEDORES.CodPrdAuto " & _
+                                                "WHERE (dbo.PRODUTOS_FORNECEDORES.CodFornecedor = @CodFornecedor) AND (dbo.PRODUTOS_FORNECEDORES.CodProduto = @Codigo) AND " & _
+                                                "(dbo.PRODUTOS.Med_X = " & SheetInfo_Array(i).getLength + SheetInfo_Array(i).getEsbY & ") AND (dbo.PRODUTOS.Med_Y = " & SheetInfo_Array(i).getWidth + SheetInfo_Array(i).getEsbX & ")"
+                            .Parameters.Clear()
+                            .Parameters.AddWithValue("@CodFornecedor", CodFornecedorVidro & "")
+                            .Parameters.AddWithValue("@Codigo", lblProduto.Text & "")
+                            .Connection = MyConnection
+                        End With
+                        ' Picks the supplier-product row matching this product, supplier and full
+                        ' sheet size, with the same size sums as the stock update above.
+                        Chapa = SQLCMD.ExecuteScalar()
+
+                        With SQLCMD
+                            .CommandType = CommandType.Text
+                            .CommandText = "update PRODUTOS_FORNECEDORES set " & _
+                                            "Stock = Stock - 1 " & _
+                                            "WHERE CodAuto = " & "'" & CStr(Chapa) & "'"
+                            .Parameters.Clear()
+                            .Connection = MyConnection
+                        End With
+                        SQLCMD.ExecuteNonQuery()
+                    End If
+
+                Next
 
             Finally
                 MyConnection.Dispose()
