@@ -63,11 +63,7 @@ Partial Public Class fmOptiview
       Dim fJaRemoveu As Boolean = False
       If Me.Controls(i).Name.Length > 6 Then
         If String.Compare(Me.Controls(i).Name.ToString.Substring(0, 7), "GLabel_") = 0 Then
-          Dim old_label As Control = Me.Controls(i)
-          Dim old_font As Font = old_label.Font
-          Me.Controls.Remove(old_label)
-          old_label.Dispose()
-          If old_font IsNot Me.Font Then old_font.Dispose()
+          Remove_GLabel(Me.Controls(i))
         Else
           i = i + 1
           fJaRemoveu = True
@@ -1348,9 +1344,7 @@ Partial Public Class fmOptiview
     fnt2.Dispose()
     grfx.Dispose()
 
-    Dim old_bmp As Image = Picture1.Image
-    Picture1.Image = bmp
-    If old_bmp IsNot Nothing Then old_bmp.Dispose()
+    Mostra_Imagem(bmp)
     ' The labels are form controls, and sending the picture back keeps them above it.
     Me.Picture1.SendToBack()
 

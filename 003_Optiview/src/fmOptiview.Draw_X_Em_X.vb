@@ -94,11 +94,7 @@ Partial Public Class fmOptiview
                 If String.Compare(Me.Controls(cont_lines).Name.ToString.Substring(0, 7), "GLabel_") = 0 Then
 
                     'Elimino a Label
-                    Dim old_label As Control = Me.Controls(cont_lines)
-                    Dim old_font As Font = old_label.Font
-                    Me.Controls.Remove(old_label)
-                    old_label.Dispose()
-                    If old_font IsNot Me.Font Then old_font.Dispose()
+                    Remove_GLabel(Me.Controls(cont_lines))
 
                     'Da mesma forma como foi removido 1 elemento do total , não incremento +1 para ir testar o próximo
                     'mas que agora já é o elemento seguinte
@@ -1338,9 +1334,7 @@ Partial Public Class fmOptiview
         Mypen_white.Dispose()
         g.Dispose()
 
-        Dim old_pic As Image = Picture1.Image
-        Picture1.Image = pic
-        If old_pic IsNot Nothing Then old_pic.Dispose()
+        Mostra_Imagem(pic)
 
         ' curentSheet counts from 0, so the first of five sheets reads "1/5".
         lblchapa.Text = (curentSheet + 1).ToString & "/" & NoUsedSheets.ToString

@@ -46,8 +46,7 @@ Partial Public Class fmOptiview
                 ' Removes the "GLabel_" labels so the drawing after the resize starts without
                 ' them.
                 If temp_control.Name.ToString.Substring(0, 7).ToString = "GLabel_" Then
-                    Me.Controls.RemoveByKey(temp_control.Name.ToString)
-                    temp_control.Dispose()
+                    Remove_GLabel(temp_control)
                     Application.DoEvents()
                 End If
             End If
@@ -107,9 +106,7 @@ Partial Public Class fmOptiview
         Dim g As Graphics = System.Drawing.Graphics.FromImage(B)
         g.Clear(Color.White)
         g.Dispose()
-        Dim OldImage As Image = Me.Picture1.Image
-        Me.Picture1.Image = B
-        If OldImage IsNot Nothing Then OldImage.Dispose()
+        Mostra_Imagem(B)
 
         If My.Settings.Avanco_Chapa = True Then
             btnPrevious.Enabled = True

@@ -529,6 +529,25 @@ Partial Public Class fmOptiview
 
     End Function
 
+    ''' <summary>
+    ''' Takes a "GLabel_" label off the form and releases it with its font.
+    ''' </summary>
+    Private Sub Remove_GLabel(ByVal Label As Control)
+        Dim Fonte As Font = Label.Font
+        Me.Controls.Remove(Label)
+        Label.Dispose()
+        If Fonte IsNot Me.Font Then Fonte.Dispose()
+    End Sub
+
+    ''' <summary>
+    ''' Shows Imagem in Picture1 and releases the picture it replaces.
+    ''' </summary>
+    Private Sub Mostra_Imagem(ByVal Imagem As Image)
+        Dim Anterior As Image = Picture1.Image
+        Picture1.Image = Imagem
+        If Anterior IsNot Nothing Then Anterior.Dispose()
+    End Sub
+
 #End Region
 
 End Class
