@@ -318,7 +318,7 @@ Partial Public Class FensaRia
             auxCharCodLote += (i + 1).ToString
             sw.WriteLine("N1(" & auxCharCodLote & ")")
 
-            auxCharchapa = "E30000=" & ((CurrentSheet.getLength + EsbY) * 10).ToString & "E30001=" & (CurrentSheet.getWidth + EsbX).ToString & "E30002="
+            auxCharchapa = "E30000=" & ((CurrentSheet.getLength + EsbY) * 10).ToString & "E30001=" & ((CurrentSheet.getWidth + EsbX) * 10).ToString & "E30002="
             ' Thickness is zero-padded to 4 digits, so 4 becomes "0004".
             For i_Endar = Chapa_Espessura.ToString.Length To 3
                 auxCharchapa += "0"
@@ -450,7 +450,7 @@ Partial Public Class FensaRia
             auxCharCodLote += (i + 1).ToString
             sw.WriteLine("N1(" & auxCharCodLote & ")")
 
-            auxCharchapa = "E30000=" & ((CurrentSheet.getLength + EsbY) * 10).ToString & "E30001=" & (CurrentSheet.getWidth + EsbX).ToString & "E30002="
+            auxCharchapa = "E30000=" & ((CurrentSheet.getLength + EsbY) * 10).ToString & "E30001=" & ((CurrentSheet.getWidth + EsbX) * 10).ToString & "E30002="
             For i_Endar = Chapa_Espessura.ToString.Length To 3
                 auxCharchapa += "0"
             Next

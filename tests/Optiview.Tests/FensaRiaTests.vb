@@ -96,7 +96,7 @@ Public Class FensaRiaTests
         Dim lines = Export(Sub(f) f.Bavelloni_Syncro("1/2", folder, CodLote, 2, 4, "FLOAT4"), Exporter(TrimmedSheet(), Sheet(1, 0, 0)), "123.opt")
 
         Dim expected As New List(Of String)
-        expected.AddRange({"%1", "N1(00000123___1)", "N2E30000=32300E30001=2270E30002=0004", "N3E30003=0001E30005=0000", "N4E30004=0", "N5(FLOAT4          )"})
+        expected.AddRange({"%1", "N1(00000123___1)", "N2E30000=32300E30001=22700E30002=0004", "N3E30003=0001E30005=0000", "N4E30004=0", "N5(FLOAT4          )"})
         expected.AddRange(SyncroBlock)
         expected.AddRange(SyncroStart)
         expected.AddRange({"L6=20.0L7=0.0L8=90L13=20.0L14=2270.0G77H9030",
@@ -104,7 +104,7 @@ Public Class FensaRiaTests
                            "L6=20.0L7=620.0L8=0L13=1020.0L14=620.0G77H9030",
                            "L6=20.0L7=20.0L8=0L13=3230.0L14=20.0G77H9030"})
         expected.AddRange(SyncroEnd)
-        expected.AddRange({"%2", "N1(00000123___2)", "N2E30000=20000E30001=1000E30002=0004", "N3E30003=0001E30005=0000", "N4E30004=0", "N5(FLOAT4          )"})
+        expected.AddRange({"%2", "N1(00000123___2)", "N2E30000=20000E30001=10000E30002=0004", "N3E30003=0001E30005=0000", "N4E30004=0", "N5(FLOAT4          )"})
         expected.AddRange(SyncroBlock)
         expected.AddRange(SyncroStart)
         expected.AddRange({"L6=0.0L7=0.0L8=90L13=0.0L14=1000.0G77H9030",
@@ -125,7 +125,7 @@ Public Class FensaRiaTests
         Dim lines = Export(Sub(f) f.Bavelloni_REV372PR("1/2", folder, CodLote, 2, 12, "FLOAT4-EXTRA-CLEAR-LOWE"), Exporter(TrimmedSheet(), Sheet(1, 0, 15)), "123.opt")
 
         Dim expected As New List(Of String)
-        expected.AddRange({"%1", "N1(00000123___1)", "N2E30000=32300E30001=2270E30002=0012", "N3E30003=0001E30005=0000", "N4E30004=0", "N5(FLOAT4-EXTRA-CLE)"})
+        expected.AddRange({"%1", "N1(00000123___1)", "N2E30000=32300E30001=22700E30002=0012", "N3E30003=0001E30005=0000", "N4E30004=0", "N5(FLOAT4-EXTRA-CLE)"})
         expected.AddRange(SyncroBlock)
         expected.Add("M02")
         expected.AddRange(SyncroStart)
@@ -134,7 +134,7 @@ Public Class FensaRiaTests
                            "L6=20.0L7=620.0L8=0L13=1020.0L14=620.0G77H9030",
                            "L6=20.0L7=20.0L8=0L13=3230.0L14=20.0G77H9030"})
         expected.AddRange(SyncroEnd)
-        expected.AddRange({"%2", "N1(00000123___2)", "N2E30000=20150E30001=1000E30002=0012", "N3E30003=0001E30005=0000", "N4E30004=0", "N5(FLOAT4-EXTRA-CLE)"})
+        expected.AddRange({"%2", "N1(00000123___2)", "N2E30000=20150E30001=10000E30002=0012", "N3E30003=0001E30005=0000", "N4E30004=0", "N5(FLOAT4-EXTRA-CLE)"})
         expected.AddRange(SyncroBlock)
         expected.Add("M02")
         expected.AddRange(SyncroStart)

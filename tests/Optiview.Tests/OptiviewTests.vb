@@ -57,6 +57,11 @@ Public Class OptiviewTests
                                  Assert.Equal("X4E20Y1388X2710Y1770", form.txtCnc.Text)
                                  Assert.NotNull(form.Picture1.Image)
                                  Assert.Equal({False, False, True, True}, Buttons(form))
+                                 ' The 1000 x 500 pieces' width label is as wide as "1000", not as "500".
+                                 Dim widthLabel = form.Controls.OfType(Of Control)().First(Function(c) c.Text = "1000")
+                                 Using bmp As New Bitmap(1, 1), g As Graphics = Graphics.FromImage(bmp)
+                                     Assert.Equal(CInt(g.MeasureString("1000", widthLabel.Font).Width), widthLabel.Width)
+                                 End Using
                                  form.Close()
                              End Using
                          End Sub)
